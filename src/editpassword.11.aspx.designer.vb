@@ -1,0 +1,551 @@
+Namespace ASP
+Partial Public Class passwords_shared_editpassword_aspx
+    Inherits Global.passwords_Shared_editpassword
+
+    '''<summary>
+    '''Control BuildControlGenericField7Date.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField7Date() As Global.Telerik.Web.UI.RadDatePicker
+        Dim ctrl As Global.Telerik.Web.UI.RadDatePicker
+        Dim fieldCtrl As Global.Telerik.Web.UI.RadDatePicker
+
+        ctrl = New Global.Telerik.Web.UI.RadDatePicker
+        Me.GenericField7Date = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField7Date"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: middle;")
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(440R, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.Skin = "Metro"
+        __BuildControl__control435(ctrl.DateInput)
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 107899, 286, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control436() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 108185, 30, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField7DateDiv.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField7DateDiv() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+        ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.GenericField7DateDiv = ctrl
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField7DateDiv"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 440px;")
+        'Begin BuildControlTree
+
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
+
+        parser.AddParsedSubObject(__BuildControl__control434())
+
+        parser.AddParsedSubObject(__BuildControlGenericField7Date())
+
+        parser.AddParsedSubObject(__BuildControl__control436())
+        'End BuildControlTree
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 107797, 424, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control437() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 108221, 98, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField7Div.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField7Div() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+        ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.GenericField7Div = ctrl
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField7Div"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-bottom: 5px;")
+        'Begin BuildControlTree
+
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
+
+        parser.AddParsedSubObject(__BuildControl__control413())
+
+        parser.AddParsedSubObject(__BuildControlGenericField7Label())
+
+        parser.AddParsedSubObject(__BuildControlGenericField7_Required())
+
+        parser.AddParsedSubObject(__BuildControl__control415())
+
+        parser.AddParsedSubObject(__BuildControlGenericField7TextDiv())
+
+        parser.AddParsedSubObject(__BuildControl__control418())
+
+        parser.AddParsedSubObject(__BuildControlGenericField7FreeTextDiv())
+
+        parser.AddParsedSubObject(__BuildControl__control421())
+
+        parser.AddParsedSubObject(__BuildControlGenericField7PasswordDiv())
+
+        parser.AddParsedSubObject(__BuildControl__control427())
+
+        parser.AddParsedSubObject(__BuildControlGenericField7SelectDiv())
+
+        parser.AddParsedSubObject(__BuildControl__control430())
+
+        parser.AddParsedSubObject(__BuildControlGenericField7RadioDiv())
+
+        parser.AddParsedSubObject(__BuildControl__control433())
+
+        parser.AddParsedSubObject(__BuildControlGenericField7DateDiv())
+
+        parser.AddParsedSubObject(__BuildControl__control437())
+        'End BuildControlTree
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 103226, 5099, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control438() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 108325, 16, True)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control439() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                <table cellpadding=""0"" cellspacing=""0"" border=""0"" width=""645px"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <td style=""vertical-align: top; width: 140px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <div style=""width: 140px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 108412, 272, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField8Label.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField8Label() As Global.System.Web.UI.WebControls.Label
+        Dim ctrl As Global.System.Web.UI.WebControls.Label
+        Dim fieldCtrl As Global.System.Web.UI.WebControls.Label
+
+        ctrl = New Global.System.Web.UI.WebControls.Label
+        Me.GenericField8Label = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField8Label"
+        ctrl.Text = "Generic Field 8"
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 108684, 85, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control440() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("*")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 108840, 1, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField8_Required.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField8_Required() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+        ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("span")
+        Me.GenericField8_Required = ctrl
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField8_Required"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "requiredField")
+        'Begin BuildControlTree
+
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
+
+        parser.AddParsedSubObject(__BuildControl__control440())
+        'End BuildControlTree
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 108769, 79, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control441() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <td style=""vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Text Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 108848, 175, True)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control442() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109069, 34, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField8.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField8() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox
+        Dim fieldCtrl As Global.System.Web.UI.WebControls.TextBox
+
+        ctrl = New Global.System.Web.UI.WebControls.TextBox
+        Me.GenericField8 = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField8"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(410R, Global.System.Web.UI.WebControls.UnitType.Pixel)
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109103, 75, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control443() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109178, 30, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField8TextDiv.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField8TextDiv() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+        ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.GenericField8TextDiv = ctrl
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField8TextDiv"
+        'Begin BuildControlTree
+
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
+
+        parser.AddParsedSubObject(__BuildControl__control442())
+
+        parser.AddParsedSubObject(__BuildControlGenericField8())
+
+        parser.AddParsedSubObject(__BuildControl__control443())
+        'End BuildControlTree
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109023, 191, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control444() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Free Text Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109214, 86, True)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control445() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109350, 34, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField8FreeText.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField8FreeText() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox
+        Dim fieldCtrl As Global.System.Web.UI.WebControls.TextBox
+
+        ctrl = New Global.System.Web.UI.WebControls.TextBox
+        Me.GenericField8FreeText = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField8FreeText"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(408R, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.Height = New Global.System.Web.UI.WebControls.Unit(75R, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.TextMode = Global.System.Web.UI.WebControls.TextBoxMode.MultiLine
+        ctrl.Rows = 5
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109384, 127, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control446() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109511, 30, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField8FreeTextDiv.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField8FreeTextDiv() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+        ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.GenericField8FreeTextDiv = ctrl
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField8FreeTextDiv"
+        'Begin BuildControlTree
+
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
+
+        parser.AddParsedSubObject(__BuildControl__control445())
+
+        parser.AddParsedSubObject(__BuildControlGenericField8FreeText())
+
+        parser.AddParsedSubObject(__BuildControl__control446())
+        'End BuildControlTree
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109300, 247, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control447() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Password Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109547, 85, True)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control448() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 290px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109682, 240, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField8Password.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField8Password() As Global.System.Web.UI.WebControls.TextBox
+        Dim ctrl As Global.System.Web.UI.WebControls.TextBox
+        Dim fieldCtrl As Global.System.Web.UI.WebControls.TextBox
+
+        ctrl = New Global.System.Web.UI.WebControls.TextBox
+        Me.GenericField8Password = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField8Password"
+        ctrl.Width = New Global.System.Web.UI.WebControls.Unit(410R, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        ctrl.TextMode = Global.System.Web.UI.WebControls.TextBoxMode.Password
+        ctrl.CssClass = "floatLeft"
+        ctrl.AutoCompleteType = Global.System.Web.UI.WebControls.AutoCompleteType.Disabled
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("autocomplete", "off")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109922, 171, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control449() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 110093, 372, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlCopyClipboard10.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlCopyClipboard10() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+        ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.CopyClipboard10 = ctrl
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "multiple")
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "CopyClipboard10"
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("passwordvalue", "")
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", "Copy to clipboard")
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("clipValue", "")
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("commandargument", "GenericField8Password¿Filler_So_Split_Works_In_Clipboard.min.js")
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-left: 4px; margin-top: 2px;")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 110465, 245, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control450() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 110710, 188, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField8VisibilityButton.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField8VisibilityButton() As Global.System.Web.UI.WebControls.ImageButton
+        Dim ctrl As Global.System.Web.UI.WebControls.ImageButton
+        Dim fieldCtrl As Global.System.Web.UI.WebControls.ImageButton
+
+        ctrl = New Global.System.Web.UI.WebControls.ImageButton
+        Me.GenericField8VisibilityButton = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField8VisibilityButton"
+        ctrl.ImageUrl = "~/images/zoomin.png"
+        ctrl.ToolTip = "Click to toggle password visibility"
+        ctrl.TabIndex = 101S
+        ctrl.CausesValidation = False
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "margin-top: 2px; margin-left: 4px;")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 110898, 229, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control451() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 111127, 140, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField8GeneratePasswordButton.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField8GeneratePasswordButton() As Global.System.Web.UI.WebControls.ImageButton
+        Dim ctrl As Global.System.Web.UI.WebControls.ImageButton
+        Dim fieldCtrl As Global.System.Web.UI.WebControls.ImageButton
+
+        ctrl = New Global.System.Web.UI.WebControls.ImageButton
+        Me.GenericField8GeneratePasswordButton = ctrl
+        ctrl.ApplyStyleSheetSkin(Me)
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField8GeneratePasswordButton"
+        ctrl.ImageUrl = "~/images/generatepassword.png"
+        ctrl.ToolTip = "Click to generate a new password"
+        ctrl.TabIndex = 101S
+        ctrl.CausesValidation = False
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "margin-left: 5px;")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 111267, 225, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control452() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 111492, 282, True)
+        Return ctrl
+    End Function
+    '''<summary>
+    '''Control BuildControlGenericField8PasswordDiv.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControlGenericField8PasswordDiv() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+        ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Me.GenericField8PasswordDiv = ctrl
+
+        fieldCtrl = ctrl
+        fieldCtrl.ID = "GenericField8PasswordDiv"
+        'Begin BuildControlTree
+
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
+
+        parser.AddParsedSubObject(__BuildControl__control448())
+
+        parser.AddParsedSubObject(__BuildControlGenericField8Password())
+
+        parser.AddParsedSubObject(__BuildControl__control449())
+
+        parser.AddParsedSubObject(__BuildControlCopyClipboard10())
+
+        parser.AddParsedSubObject(__BuildControl__control450())
+
+        parser.AddParsedSubObject(__BuildControlGenericField8VisibilityButton())
+
+        parser.AddParsedSubObject(__BuildControl__control451())
+
+        parser.AddParsedSubObject(__BuildControlGenericField8GeneratePasswordButton())
+
+        parser.AddParsedSubObject(__BuildControl__control452())
+        'End BuildControlTree
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 109632, 2148, False)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control453() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Select List Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 111780, 88, True)
+        Return ctrl
+    End Function
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Private Function __BuildControl__control454() As Global.System.Web.UI.LiteralControl
+        Dim ctrl As Global.System.Web.UI.LiteralControl
+
+        ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                ")
+
+        __PageInspector_SetTraceData(ctrl, Nothing, 111916, 34, True)
+        Return ctrl
+    End Function
+
+End Class
+End Namespace
