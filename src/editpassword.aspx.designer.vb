@@ -57,7 +57,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Return Nothing
     End Function
 
-    Private Sub __PageInspector_SetTraceData(ByVal parameters() As Object)
+    Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters() As Object)
         If (__PageInspector_SetTraceDataMethod IsNot Nothing) Then
             __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
         End If
