@@ -1,12 +1,13 @@
 ' Runs in the ASP.NET application domain that ApplicationHost makes over the test output folder,
 ' which holds site/web.config and the site's assemblies: requests the page that web.config maps
-' to its URL, with the query string, Session values, posted form and hosts each test chooses.
+' to its URL, with the query string, Session values, posted form and listed values each test
+' chooses.
 Public Class Host
     Inherits MarshalByRefObject
 
     Public Const PagePath As String = "/passwords/shared/editpassword.aspx"
 
-    Public Function Request(query As String, Optional session As Hashtable = Nothing, Optional form As String = Nothing, Optional hosts As String() = Nothing) As String
+    Public Function Request(query As String, Optional session As Hashtable = Nothing, Optional form As String = Nothing, Optional lists As Hashtable = Nothing) As String
         Dim handlers = CType(WebConfigurationManager.GetSection("system.web/httpHandlers"), HttpHandlersSection).Handlers
         Dim handler = handlers.Cast(Of HttpHandlerAction)().Single(Function(action) action.Path = PagePath)
         Using output As New StringWriter()
@@ -18,18 +19,28 @@ Public Class Host
             SessionStateUtility.AddHttpSessionStateToContext(context, New HttpSessionStateContainer("test", items, New HttpStaticObjectsCollection(), 20, True, HttpCookieMode.UseCookies, SessionStateMode.InProc, False))
             HttpContext.Current = context
             Dim page = CType(Activator.CreateInstance(Type.GetType(handler.Type, True)), Page)
-            If hosts IsNot Nothing Then
-                AddHandler page.Load, Sub()
-                                          Dim box = CType(page.FindControl("DomainOrHost"), WebControls.DataBoundControl)
-                                          box.DataSource = hosts.Select(Function(host, index) New With {.ID = index, .DomainOrHost = host})
-                                          box.DataBind()
-                                      End Sub
-            End If
+            ' Binds each listed control on Load, as a code-behind would.
+            AddHandler page.Load, Sub()
+                                      For Each entry As DictionaryEntry In If(lists, New Hashtable())
+                                          Dim list = CType(page.FindControl(CStr(entry.Key)), WebControls.DataBoundControl)
+                                          list.DataSource = CType(entry.Value, String()).Select(Function(value) New ListedValue With {.DomainOrHost = value})
+                                          list.DataBind()
+                                      Next
+                                  End Sub
             page.ProcessRequest(context)
             context.Response.Flush()
             Return output.ToString()
         End Using
     End Function
+
+    ' A listed value: a host's DomainOrHost, and the text of an item in a list control.
+    Private Class ListedValue
+        Public Property DomainOrHost As String
+
+        Public Overrides Function ToString() As String
+            Return DomainOrHost
+        End Function
+    End Class
 
     ' A browser's request: a GET, or a POST of the given url-encoded form.
     Private Class BrowserRequest
