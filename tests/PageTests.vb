@@ -25,7 +25,8 @@ Public Class PageTests
         For Each name In {"Reset Options", "Heartbeat Options", "Browser Form Fields"}
             Assert.DoesNotContain(">" & name & "</a>", html)
         Next
-        For Each id In {"form1", "PasswordDetailsPage", "NotesPage", "SecurityPage", "ADActionsTab", "Title_Field", "UserName", "Password", "RadEditor1"}
+        For Each id In {"form1", "PasswordDetailsPage", "NotesPage", "SecurityPage", "ADActionsTab", "PasswordResetOptionsTab", "PasswordValidationTab", "BrowserPage",
+                        "Title_Field", "UserName", "Password", "RadEditor1"}
             Assert.Contains("id=""" & id & """", html)
         Next
     End Sub

@@ -36,6 +36,7 @@ Namespace Telerik.Web.UI
 
         Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
+            If Not IsEnabled Then writer.AddAttribute(HtmlTextWriterAttribute.Disabled, "disabled")
             If AutoPostBack Then writer.AddAttribute(HtmlTextWriterAttribute.Onchange, PostBackReference(""))
             MyBase.AddAttributesToRender(writer)
         End Sub
