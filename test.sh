@@ -4,4 +4,4 @@ set -eu
 cd "$(dirname "$0")"
 dotnet build tests/Tests.vbproj -nologo -v q
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
-mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" tests/bin/site/bin/Tests.dll -noshadow
+mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" tests/bin/site/bin/Tests.dll -noshadow -parallel none
