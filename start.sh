@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Builds the site and serves it on 127.0.0.1: Debian's fastcgi-mono-server4 runs the ASP.NET
 # application in site/, and nginx passes requests to it. PORT (default 8080) is the web port,
-# FASTCGI_PORT (default 9000) the port between them. Serves until stopped.
+# FASTCGI_PORT (default 9000) the port between them. Serves until stopped, or until either server exits.
 set -eu
 PATH=$PATH:/usr/sbin
 cd "$(dirname "$0")"
@@ -36,4 +36,4 @@ trap 'exit 0' INT TERM
 fastcgi-mono-server4 /applications=/:"$site" /socket=tcp:127.0.0.1:"$fastcgi_port" &
 nginx -c "$run/nginx.conf" &
 echo "http://127.0.0.1:$port/passwords/shared/editpassword.aspx"
-wait
+wait -n

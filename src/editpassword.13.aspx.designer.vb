@@ -176,7 +176,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Me.GenericField9Select.CausesValidation = False
         Me.GenericField9Select.Width = New System.Web.UI.WebControls.Unit(414, System.Web.UI.WebControls.UnitType.Pixel)
         Me.GenericField9Select.MaxHeight = New System.Web.UI.WebControls.Unit(220, System.Web.UI.WebControls.UnitType.Pixel)
-        Me.GenericField9Select.Filter = Telerik.Web.UI.RadComboBoxFilter.StartsWith
+        Me.GenericField9Select.Filter = Telerik.Web.UI.RadComboBoxFilter.Contains
         Me.GenericField9Select.AllowCustomText = False
         Me.GenericField9Select.MarkFirstMatch = False
         Me.GenericField9Select.OnClientFocus = "OnClientFocus"

@@ -19,11 +19,11 @@ Public Class Host
             SessionStateUtility.AddHttpSessionStateToContext(context, New HttpSessionStateContainer("test", items, New HttpStaticObjectsCollection(), 20, True, HttpCookieMode.UseCookies, SessionStateMode.InProc, False))
             HttpContext.Current = context
             Dim page = CType(Activator.CreateInstance(Type.GetType(handler.Type, True)), Page)
-            ' Binds each listed control on Load, as a code-behind would.
+            ' Binds each listed control on Load, as a code-behind would; one listed as Nothing has no data source.
             AddHandler page.Load, Sub()
                                       For Each entry As DictionaryEntry In If(lists, New Hashtable())
                                           Dim list = CType(page.FindControl(CStr(entry.Key)), WebControls.DataBoundControl)
-                                          list.DataSource = CType(entry.Value, String()).Select(Function(value) New ListedValue With {.DomainOrHost = value})
+                                          list.DataSource = CType(entry.Value, String())?.Select(Function(value) New ListedValue With {.DomainOrHost = value})
                                           list.DataBind()
                                       Next
                                   End Sub

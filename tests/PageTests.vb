@@ -76,6 +76,7 @@ Public Class PageTests
         Assert.Equal(2, Regex.Matches(html, "<img id=""\w+_DomainHostImage"" src=""[^""]*black-hosts-12.png""").Count)
         Assert.Contains("&nbsp;" & vbCrLf & Space(33) & "web01 &lt;dmz&gt;" & vbCrLf, html)
         Assert.Contains("&nbsp;" & vbCrLf & Space(33) & "db.example.com" & vbCrLf, html)
+        Assert.DoesNotContain("_DomainHostImage", Site.Request("", lists:=New Hashtable From {{"DomainOrHost", Nothing}}))
     End Sub
 
 End Class

@@ -33,7 +33,7 @@ Namespace Telerik.Web.UI
 
         Protected Overrides Sub PerformDataBinding(data As IEnumerable)
             Controls.Clear()
-            For Each dataItem In data
+            For Each dataItem In If(data, {})
                 Dim item As New AutoCompleteBox.DropDownItem(dataItem)
                 DropDownItemTemplate.InstantiateIn(item)
                 Controls.Add(item)

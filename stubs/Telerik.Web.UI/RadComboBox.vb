@@ -8,7 +8,6 @@ Namespace Telerik.Web.UI
 
     Public Enum RadComboBoxFilter
         Contains
-        StartsWith
     End Enum
 
     Public Class RadComboBox
