@@ -1,7 +1,8 @@
 #!/usr/bin/env bash
 # Builds the site and serves it on 127.0.0.1: Debian's fastcgi-mono-server4 runs the ASP.NET
 # application in site/, and nginx passes requests to it. PORT (default 8080) is the web port,
-# FASTCGI_PORT (default 9000) the port between them. Serves until stopped, or until either server exits.
+# FASTCGI_PORT (default 9000) the port between them. Serves until stopped, or until either server
+# exits.
 set -eu
 PATH=$PATH:/usr/sbin
 cd "$(dirname "$0")"
