@@ -1,612 +1,204 @@
-Imports System.Web.UI
-Imports System.Web.UI.HtmlControls
-Imports System.Web.UI.WebControls
-Imports Telerik.Web.UI
+Option Strict On
+Option Explicit On
+
 
 Namespace ASP
-
-    Partial Public Class passwords_shared_editpassword_aspx
-        Inherits Global.passwords_Shared_editpassword
-
-        ''' <summary>
-        ''' This builds the page head: three links, a literal, the title, a literal, a code block,
-        ''' another literal and RadCodeBlock1, in that order.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlHead1() As HtmlHead
-            Dim __ctrl As HtmlHead = New HtmlHead("head")
-            ' The field is assigned before any children are attached, so Head1 points at this
-            ' instance for the rest of the build.
-            Me.Head1 = __ctrl
-            __ctrl.ID = "Head1"
-            ' The first link is built before the parser cast, but it is still the first child
-            ' added, so render order is unchanged.
-            Dim link1 As HtmlLink = Me.__BuildControl__control3()
-            Dim link2 As HtmlLink
-            Dim link3 As HtmlLink
-            Dim literal1 As LiteralControl
-            Dim title1 As HtmlTitle
-            Dim headLiteral As Literal
-            Dim codeBlock As RadCodeBlock
-            Dim literal2 As LiteralControl
-            Dim radCodeBlock1 As RadCodeBlock
-            ' Child controls go into the head in the order they are added here, and that order is
-            ' the order they render in. Moving a call changes the emitted head, for example
-            ' placing the title before the stylesheet links.
-            Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
-            __parser.AddParsedSubObject(link1)
-            link2 = Me.__BuildControl__control4()
-            __parser.AddParsedSubObject(link2)
-            link3 = Me.__BuildControl__control5()
-            __parser.AddParsedSubObject(link3)
-            literal1 = Me.__BuildControl__control6()
-            __parser.AddParsedSubObject(literal1)
-            title1 = Me.__BuildControl__control7()
-            __parser.AddParsedSubObject(title1)
-            headLiteral = Me.__BuildControllitHead()
-            __parser.AddParsedSubObject(headLiteral)
-            codeBlock = Me.__BuildControl__control8()
-            __parser.AddParsedSubObject(codeBlock)
-            literal2 = Me.__BuildControl__control9()
-            __parser.AddParsedSubObject(literal2)
-            radCodeBlock1 = Me.__BuildControlRadCodeBlock1()
-            __parser.AddParsedSubObject(radCodeBlock1)
-            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 408, 44859, False})
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control10() As LiteralControl
-            ' This literal carries the raw line breaks and opening body tag text between the head
-            ' and the body content, so the surrounding markup keeps its layout.
-            Dim __ctrl As LiteralControl = New LiteralControl(vbCrLf & "<body>" & vbCrLf & "    ")
-            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 45267, 14, True})
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control11() As LiteralControl
-            Dim __ctrl As LiteralControl = New LiteralControl(vbCrLf & "    ")
-            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 45313, 6, True})
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlRadScriptManager1() As RadScriptManager
-            ' The Telerik script manager supplies the client scripts that the AJAX settings and
-            ' Timer1 rely on for partial-page updates.
-            Dim __ctrl As RadScriptManager = New RadScriptManager()
-            Me.RadScriptManager1 = __ctrl
-            __ctrl.ID = "RadScriptManager1"
-            ' AsyncPostBackTimeout is in seconds, so 3600 lets a partial-page request run for up
-            ' to one hour (3600 / 60 = 60 minutes) before the client gives up on it. A lower value
-            ' cuts off slow updates sooner.
-            __ctrl.AsyncPostBackTimeout = 3600
-            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 45319, 119, False})
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control12() As LiteralControl
-            Dim __ctrl As LiteralControl = New LiteralControl(vbCrLf & "    ")
-            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 45438, 6, True})
-            Return __ctrl
-        End Function
-
-        ''' <summary>
-        ''' This is the ASP.NET AJAX timer control, which posts back from the browser, as opposed to
-        ''' a server-side timer.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlTimer1() As Global.System.Web.UI.Timer
-            ' The new timer is assigned to the Timer1 field, so the page refers to this same
-            ' instance when deciding whether it ticks.
-            Dim __ctrl As Global.System.Web.UI.Timer = New Global.System.Web.UI.Timer()
-            Me.Timer1 = __ctrl
-            __ctrl.ID = "Timer1"
-            ' Interval is in milliseconds, so 1000 gives one tick per second. Each tick is a
-            ' partial postback, so a one-hour session of ticking costs 3600 requests.
-            __ctrl.Interval = 1000
-            ' The timer starts disabled, so the page sends no tick postbacks until Enabled is set
-            ' to True at run time. Setting this to True would refresh the code panel every second
-            ' from the first page load.
-            __ctrl.Enabled = False
-            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 45444, 72, False})
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control13() As LiteralControl
-            Dim __ctrl As LiteralControl = New LiteralControl(vbCrLf & "    ")
-            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 45516, 6, True})
-            Return __ctrl
-        End Function
-
-        ''' <summary>
-        ''' ControlID is matched against control IDs as a plain string. Renaming a control in the
-        ''' markup means changing this string too, and the compiler will not catch a mismatch.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control17() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "OTPIssuer"
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control18() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "OTPPassword"
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control19() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "TimeRemainingLabel"
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control20() As AjaxUpdatedControl
-            ' progressBar is updated together with TimeRemainingLabel, so the bar and the seconds
-            ' label always come from the same response.
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "progressBar"
-            Return __ctrl
-        End Function
-
-        ''' <summary>
-        ''' The four controls are added in a fixed order: issuer, code, remaining time, progress
-        ''' bar. Keep the same order in the Timer1 list at the matching place.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control16(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control17()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control18()
-            __ctrl.Add(__ctrl2)
-            Dim __ctrl3 As AjaxUpdatedControl = Me.__BuildControl__control19()
-            __ctrl.Add(__ctrl3)
-            Dim __ctrl4 As AjaxUpdatedControl = Me.__BuildControl__control20()
-            __ctrl.Add(__ctrl4)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control15() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            ' Clicking StartTimerButton refreshes the issuer, the code, the remaining-time label
-            ' and the progress bar in one partial update. Any control missing from this list keeps
-            ' its old markup after the click.
-            __ctrl.AjaxControlID = "StartTimerButton"
-            Me.__BuildControl__control16(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        ''' <summary>
-        ''' These are new objects for the Timer1 setting, not the ones built for StartTimerButton.
-        ''' Each AjaxSetting fills its own UpdatedControls collection.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control23() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "OTPIssuer"
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control24() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "OTPPassword"
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control25() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "TimeRemainingLabel"
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control26() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "progressBar"
-            Return __ctrl
-        End Function
-
-        ''' <summary>
-        ''' This collection mirrors the StartTimerButton list control for control, so both triggers
-        ''' redraw an identical set.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control22(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control23()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control24()
-            __ctrl.Add(__ctrl2)
-            Dim __ctrl3 As AjaxUpdatedControl = Me.__BuildControl__control25()
-            __ctrl.Add(__ctrl3)
-            Dim __ctrl4 As AjaxUpdatedControl = Me.__BuildControl__control26()
-            __ctrl.Add(__ctrl4)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control21() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            ' Each Timer1 tick re-renders exactly the same four controls as the StartTimerButton
-            ' setting. When a code display control is added or renamed, change both lists
-            ' together, or the two refresh paths will show different states.
-            __ctrl.AjaxControlID = "Timer1"
-            Me.__BuildControl__control22(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control29() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            ' The visibility button lists itself among its own updated controls, so any change
-            ' made to the button during the request is rendered along with the password box.
-            __ctrl.ControlID = "GenericField1VisibilityButton"
-            ' Inline render mode wraps the updated control in a span instead of a div. The button
-            ' and its password box then stay in the text flow instead of each starting a new
-            ' block.
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control30() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField1Password"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control28(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control29()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control30()
-            __ctrl.Add(__ctrl2)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control27() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            ' Every password field follows the same pattern: a visibility setting and a generate
-            ' setting, and each updates the triggering button plus that field's password box. Keep
-            ' new fields consistent with fields 1 to 5.
-            __ctrl.AjaxControlID = "GenericField1VisibilityButton"
-            Me.__BuildControl__control28(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control33() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            ' The generate button also lists itself, so its markup is re-rendered together with
-            ' the newly filled password box.
-            __ctrl.ControlID = "GenericField1GeneratePasswordButton"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control34() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            ' Both field 1 settings update GenericField1Password, so the show/hide and generate
-            ' responses each carry the current state of the box.
-            __ctrl.ControlID = "GenericField1Password"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control32(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control33()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control34()
-            __ctrl.Add(__ctrl2)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control31() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            __ctrl.AjaxControlID = "GenericField1GeneratePasswordButton"
-            Me.__BuildControl__control32(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control37() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField2VisibilityButton"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control38() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField2Password"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control36(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control37()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control38()
-            __ctrl.Add(__ctrl2)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control35() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            __ctrl.AjaxControlID = "GenericField2VisibilityButton"
-            Me.__BuildControl__control36(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control41() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField2GeneratePasswordButton"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control42() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField2Password"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control40(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control41()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control42()
-            __ctrl.Add(__ctrl2)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control39() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            __ctrl.AjaxControlID = "GenericField2GeneratePasswordButton"
-            Me.__BuildControl__control40(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control45() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField3VisibilityButton"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control46() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField3Password"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control44(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control45()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control46()
-            __ctrl.Add(__ctrl2)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control43() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            __ctrl.AjaxControlID = "GenericField3VisibilityButton"
-            Me.__BuildControl__control44(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control49() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField3GeneratePasswordButton"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control50() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField3Password"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control48(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control49()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control50()
-            __ctrl.Add(__ctrl2)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control47() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            __ctrl.AjaxControlID = "GenericField3GeneratePasswordButton"
-            Me.__BuildControl__control48(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control53() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField4VisibilityButton"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control54() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField4Password"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control52(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control53()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control54()
-            __ctrl.Add(__ctrl2)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control51() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            __ctrl.AjaxControlID = "GenericField4VisibilityButton"
-            Me.__BuildControl__control52(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control57() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField4GeneratePasswordButton"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control58() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField4Password"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control56(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control57()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control58()
-            __ctrl.Add(__ctrl2)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control55() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            __ctrl.AjaxControlID = "GenericField4GeneratePasswordButton"
-            Me.__BuildControl__control56(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control61() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField5VisibilityButton"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control62() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField5Password"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control60(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control61()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control62()
-            __ctrl.Add(__ctrl2)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control59() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            __ctrl.AjaxControlID = "GenericField5VisibilityButton"
-            Me.__BuildControl__control60(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control65() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField5GeneratePasswordButton"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control66() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField5Password"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control64(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control65()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control66()
-            __ctrl.Add(__ctrl2)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control63() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            __ctrl.AjaxControlID = "GenericField5GeneratePasswordButton"
-            Me.__BuildControl__control64(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control69() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField6VisibilityButton"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control70() As AjaxUpdatedControl
-            Dim __ctrl As AjaxUpdatedControl = New AjaxUpdatedControl()
-            __ctrl.ControlID = "GenericField6Password"
-            __ctrl.UpdatePanelRenderMode = UpdatePanelRenderMode.Inline
-            Return __ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control68(ByVal __ctrl As AjaxUpdatedControlsCollection)
-            Dim __ctrl1 As AjaxUpdatedControl = Me.__BuildControl__control69()
-            __ctrl.Add(__ctrl1)
-            Dim __ctrl2 As AjaxUpdatedControl = Me.__BuildControl__control70()
-            __ctrl.Add(__ctrl2)
-        End Sub
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control67() As AjaxSetting
-            Dim __ctrl As AjaxSetting = New AjaxSetting()
-            ' Field 6 has a visibility setting here, wired in the same shape as fields 1 to 5.
-            __ctrl.AjaxControlID = "GenericField6VisibilityButton"
-            Me.__BuildControl__control68(__ctrl.UpdatedControls)
-            Return __ctrl
-        End Function
-
-    End Class
-
+<System.Runtime.CompilerServices.CompilerGlobalScope()>
+Partial Public Class passwords_shared_editpassword_aspx
+    Inherits Global.passwords_Shared_editpassword
+
+    Private Shared __initialized As Boolean
+
+    Private Shared __stringResource As Object
+
+    Private Shared __fileDependencies As Object
+
+    Private Shared __PageInspector_SetTraceDataMethod As System.Reflection.MethodInfo = __PageInspector_LoadHelper("SetTraceData")
+
+    Private Shared __PageInspector_BeginRenderTracingMethod As System.Reflection.MethodInfo = __PageInspector_LoadHelper("BeginRenderTracing")
+
+    Private Shared __PageInspector_EndRenderTracingMethod As System.Reflection.MethodInfo = __PageInspector_LoadHelper("EndRenderTracing")
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Public Sub New()
+        MyBase.New()
+        Me.AppRelativeVirtualPath = "~/passwords/shared/editpassword.aspx"
+        If (__initialized = False) Then
+            __stringResource = Me.ReadStringResource()
+            Dim dependencies() As String
+            ReDim dependencies(1)
+            dependencies(0) = "~/passwords/shared/editpassword.aspx"
+            dependencies(1) = "~/passwords/shared/editpassword.aspx.vb"
+            __fileDependencies = Me.GetWrappedFileDependencies(dependencies)
+            __initialized = True
+        End If
+        Me.Server.ScriptTimeout = 30000000
+    End Sub
+
+    Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control2() As System.Web.UI.LiteralControl
+        Dim __ctrl As System.Web.UI.LiteralControl
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "<!DOCTYPE html>" & vbCrLf & vbCrLf & "<html xmlns=""http://www.w3.org/1999/xhtml"">" & vbCrLf)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 340, 68, True})
+        Return __ctrl
+    End Function
+
+    Private Shared Function __PageInspector_LoadHelper(ByVal helperName As String) As System.Reflection.MethodInfo
+        Dim helperType As System.Type = System.Type.GetType("Microsoft.WebTools.BrowserLink.Runtime.WebForms.TraceHelpers, Microsoft.WebTools.BrowserLink.Tracing, Version=16.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a", False, False)
+        If (helperType IsNot Nothing) Then
+            Return helperType.GetMethod(helperName)
+        End If
+        Return Nothing
+    End Function
+
+    Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters() As Object)
+        If (__PageInspector_SetTraceDataMethod IsNot Nothing) Then
+            __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
+        End If
+    End Sub
+
+    Private Sub __PageInspector_BeginRenderTracing(ByVal parameters() As Object)
+        If (__PageInspector_BeginRenderTracingMethod IsNot Nothing) Then
+            __PageInspector_BeginRenderTracingMethod.Invoke(Nothing, parameters)
+        End If
+    End Sub
+
+    Private Sub __PageInspector_EndRenderTracing(ByVal parameters() As Object)
+        If (__PageInspector_EndRenderTracingMethod IsNot Nothing) Then
+            __PageInspector_EndRenderTracingMethod.Invoke(Nothing, parameters)
+        End If
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control3() As System.Web.UI.HtmlControls.HtmlLink
+        Dim __ctrl As System.Web.UI.HtmlControls.HtmlLink
+        __ctrl = New System.Web.UI.HtmlControls.HtmlLink()
+        __ctrl.Href = "~/App_Themes/stylesheet-8000.css"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("rel", "stylesheet")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "text/css")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 442, 81, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control4() As System.Web.UI.HtmlControls.HtmlLink
+        Dim __ctrl As System.Web.UI.HtmlControls.HtmlLink
+        __ctrl = New System.Web.UI.HtmlControls.HtmlLink()
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("rel", "stylesheet")
+        __ctrl.Href = "/App_Themes/KendoUI/2019.2.619/kendo.common.min.css"
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 525, 84, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control5() As System.Web.UI.HtmlControls.HtmlLink
+        Dim __ctrl As System.Web.UI.HtmlControls.HtmlLink
+        __ctrl = New System.Web.UI.HtmlControls.HtmlLink()
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("rel", "stylesheet")
+        __ctrl.Href = "/App_Themes/KendoUI/2019.2.619/kendo.nova.min.css"
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 611, 82, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control6() As System.Web.UI.LiteralControl
+        Dim __ctrl As System.Web.UI.LiteralControl
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+            "<script type=""text/javascript"" src=""/App_JScript/jquery-3.4.1.min.js""></script>" & vbCrLf & _
+            "<script type=""text/javascript"" src=""/App_JScript/xss.js""></script>" & vbCrLf & _
+            "<script type=""text/javascript"" src=""/App_JScript/cs_library-8806.min.js""></script>" & vbCrLf & _
+            "<script type=""text/javascript"" src=""/App_JScript/clipboard.min.js""></script>" & vbCrLf & _
+            "<script type=""text/javascript"" src=""/App_JScript/pwned_build8582.js""></script>" & vbCrLf & _
+            "<script src=""/App_JScript/KendoUI/2019.2.619/kendo.all.min.js""></script>" & vbCrLf & vbCrLf & "    ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 693, 473, True})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control7() As System.Web.UI.HtmlControls.HtmlTitle
+        Dim __ctrl As System.Web.UI.HtmlControls.HtmlTitle
+        __ctrl = New System.Web.UI.HtmlControls.HtmlTitle()
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 1166, 15, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControllitHead() As System.Web.UI.WebControls.Literal
+        Dim __ctrl As System.Web.UI.WebControls.Literal
+        __ctrl = New System.Web.UI.WebControls.Literal()
+        Me.litHead = __ctrl
+        __ctrl.ID = "litHead"
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 1183, 43, False})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control8() As Global.Telerik.Web.UI.RadCodeBlock
+        Dim __ctrl As Global.Telerik.Web.UI.RadCodeBlock
+        __ctrl = New Global.Telerik.Web.UI.RadCodeBlock()
+        __ctrl.SetRenderMethodDelegate(New System.Web.UI.RenderMethod(AddressOf Me.__Render__control8))
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 1228, 1331, False})
+        Return __ctrl
+    End Function
+
+    Private Sub __Render__control8(ByVal __w As System.Web.UI.HtmlTextWriter, ByVal parameterContainer As System.Web.UI.Control)
+        Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/passwords/shared/editpassword.aspx", 1265, 349, True})
+        Me.WriteUTF8ResourceString(__w, 0, 349, True)
+        Me.__PageInspector_EndRenderTracing(New Object() {__w})
+        Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/passwords/shared/editpassword.aspx", 1614, 131, False})
+        __w.Write(Global.Telerik.Web.SkinRegistrar.GetWebResourceUrl(Me.Page, GetType(Global.Telerik.Web.UI.RadGrid), "Telerik.Web.UI.Skins.Metro.Common.radActionsSprite.png"))
+        Me.__PageInspector_EndRenderTracing(New Object() {__w})
+        Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/passwords/shared/editpassword.aspx", 1745, 630, True})
+        Me.WriteUTF8ResourceString(__w, 349, 630, True)
+        Me.__PageInspector_EndRenderTracing(New Object() {__w})
+        Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/passwords/shared/editpassword.aspx", 2375, 132, False})
+        __w.Write(Global.Telerik.Web.SkinRegistrar.GetWebResourceUrl(Me.Page, GetType(Global.Telerik.Web.UI.RadGrid), "Telerik.Web.UI.Skins.Simple.TabStrip.TabStripStates.png"))
+        Me.__PageInspector_EndRenderTracing(New Object() {__w})
+        Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/passwords/shared/editpassword.aspx", 2507, 29, True})
+        __w.Write(");" & vbCrLf & "        }" & vbCrLf & "    </style>" & vbCrLf)
+        Me.__PageInspector_EndRenderTracing(New Object() {__w})
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control9() As System.Web.UI.LiteralControl
+        Dim __ctrl As System.Web.UI.LiteralControl
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+            "     <style type=""text/css"">" & vbCrLf & _
+            "        body, form, html" & vbCrLf & _
+            "        { " & vbCrLf & _
+            "        " & vbTab & "/* We need to change the autoflow here compare to stylesheet-7000.css as we are using a table to wrap all content so the Password Strength image will scroll with the page. " & vbCrLf & _
+            "               To ensure the image scrolls we need 'position: absolute' on the wrapping table */" & vbCrLf & _
+            vbTab & "        overflow: hidden !important; /* Disabling overflow so there is not such a large white space at the bottom of the page underneath the buttons*/" & vbCrLf & _
+            vbTab & "        height: 100%;" & vbCrLf & _
+            "            margin: 0;" & vbCrLf & _
+            "            padding: 0;" & vbCrLf & _
+            "        } " & vbCrLf & vbCrLf & _
+            "        #progressBar {" & vbCrLf & _
+            "            display: block;" & vbCrLf & _
+            "            height: 15px;" & vbCrLf & _
+            "            margin-bottom: 10px;" & vbCrLf & _
+            "        }  " & vbCrLf & _
+            "    </style>" & vbCrLf & _
+            "    ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 2559, 736, True})
+        Return __ctrl
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadCodeBlock1() As Global.Telerik.Web.UI.RadCodeBlock
+        Dim __ctrl As Global.Telerik.Web.UI.RadCodeBlock
+        __ctrl = New Global.Telerik.Web.UI.RadCodeBlock()
+        Me.RadCodeBlock1 = __ctrl
+        __ctrl.ID = "RadCodeBlock1"
+        __ctrl.SetRenderMethodDelegate(New System.Web.UI.RenderMethod(AddressOf Me.__RenderRadCodeBlock1))
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 3295, 41960, False})
+        Return __ctrl
+    End Function
+End Class
 End Namespace
