@@ -13,13 +13,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "08"
         item.Value = "08"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 141698
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 141698, 48, False})
         Return item
     End Function
 
@@ -29,13 +23,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "09"
         item.Value = "09"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 141792
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 141792, 48, False})
         Return item
     End Function
 
@@ -45,13 +33,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "10"
         item.Value = "10"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 141886
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 141886, 48, False})
         Return item
     End Function
 
@@ -61,13 +43,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "11"
         item.Value = "11"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 141980
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 141980, 48, False})
         Return item
     End Function
 
@@ -77,13 +53,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "12"
         item.Value = "12"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 142074
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 142074, 48, False})
         Return item
     End Function
 
@@ -93,13 +63,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "13"
         item.Value = "13"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 142168
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 142168, 48, False})
         Return item
     End Function
 
@@ -109,13 +73,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "14"
         item.Value = "14"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 142262
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 142262, 48, False})
         Return item
     End Function
 
@@ -125,13 +83,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "15"
         item.Value = "15"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 142356
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 142356, 48, False})
         Return item
     End Function
 
@@ -141,13 +93,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "16"
         item.Value = "16"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 142450
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 142450, 48, False})
         Return item
     End Function
 
@@ -157,13 +103,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "17"
         item.Value = "17"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 142544
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 142544, 48, False})
         Return item
     End Function
 
@@ -173,13 +113,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "18"
         item.Value = "18"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 142638
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 142638, 48, False})
         Return item
     End Function
 
@@ -189,13 +123,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "19"
         item.Value = "19"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 142732
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 142732, 48, False})
         Return item
     End Function
 
@@ -205,13 +133,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "20"
         item.Value = "20"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 142826
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 142826, 48, False})
         Return item
     End Function
 
@@ -221,13 +143,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "21"
         item.Value = "21"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 142920
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 142920, 48, False})
         Return item
     End Function
 
@@ -237,13 +153,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "22"
         item.Value = "22"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 143014
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 143014, 48, False})
         Return item
     End Function
 
@@ -253,13 +163,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "23"
         item.Value = "23"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 143108
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 143108, 48, False})
         Return item
     End Function
 
@@ -328,26 +232,14 @@ Partial Public Class passwords_shared_editpassword_aspx
         combo.DropDownWidth = size
         combo.DropDownCssClass = "multipleRowsColumns"
         __BuildControl__control614(combo.Items)
-        Dim traceData(4) As Object
-        traceData(0) = combo
-        traceData(1) = Nothing
-        traceData(2) = 140695
-        traceData(3) = 2571
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 140695, 2571, False})
         Return combo
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control639() As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "                                    &nbsp;Hour(s)&nbsp;" & vbCrLf & "                                            ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 143266
-        traceData(3) = 103
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 143266, 103, True})
         Return literal
     End Function
 
@@ -358,13 +250,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.Text = "00"
         item.Value = "00"
         item.Selected = True
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 143619
-        traceData(3) = 64
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 143619, 64, False})
         Return item
     End Function
 
@@ -374,13 +260,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "05"
         item.Value = "05"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 143737
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 143737, 48, False})
         Return item
     End Function
 
@@ -390,13 +270,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "10"
         item.Value = "10"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 143839
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 143839, 48, False})
         Return item
     End Function
 
@@ -406,13 +280,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "15"
         item.Value = "15"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 143941
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 143941, 48, False})
         Return item
     End Function
 
@@ -422,13 +290,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "20"
         item.Value = "20"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 144043
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 144043, 48, False})
         Return item
     End Function
 
@@ -438,13 +300,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "25"
         item.Value = "25"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 144145
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 144145, 48, False})
         Return item
     End Function
 
@@ -454,13 +310,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "30"
         item.Value = "30"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 144247
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 144247, 48, False})
         Return item
     End Function
 
@@ -470,13 +320,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "35"
         item.Value = "35"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 144349
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 144349, 48, False})
         Return item
     End Function
 
@@ -486,13 +330,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "40"
         item.Value = "40"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 144451
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 144451, 48, False})
         Return item
     End Function
 
@@ -502,13 +340,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "45"
         item.Value = "45"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 144553
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 144553, 48, False})
         Return item
     End Function
 
@@ -518,13 +350,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "50"
         item.Value = "50"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 144655
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 144655, 48, False})
         Return item
     End Function
 
@@ -534,13 +360,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "55"
         item.Value = "55"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 144757
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 144757, 48, False})
         Return item
     End Function
 
@@ -585,13 +405,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         combo.DropDownWidth = size
         combo.DropDownCssClass = "multipleRowsColumns"
         __BuildControl__control640(combo.Items)
-        Dim traceData(4) As Object
-        traceData(0) = combo
-        traceData(1) = Nothing
-        traceData(2) = 143369
-        traceData(3) = 1562
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 143369, 1562, False})
         Return combo
     End Function
 
@@ -607,13 +421,7 @@ Partial Public Class passwords_shared_editpassword_aspx
             "                             <td style=""height: 25px;"">Password Export</td>" & vbCrLf &
             "                             <td style=""height: 25px;"">&nbsp;&nbsp;</td>" & vbCrLf &
             "                             <td style=""height: 25px;"">")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 144931
-        traceData(3) = 526
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 144931, 526, True})
         Return literal
     End Function
 
@@ -624,13 +432,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         box.ApplyStyleSheetSkin(Me)
         box.ID = "AllowExport"
         box.Checked = True
-        Dim traceData(4) As Object
-        traceData(0) = box
-        traceData(1) = Nothing
-        traceData(2) = 145457
-        traceData(3) = 63
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {box, Nothing, 145457, 63, False})
         Return box
     End Function
 
@@ -641,26 +443,14 @@ Partial Public Class passwords_shared_editpassword_aspx
             "                     </table>" & vbCrLf &
             "                    </div>" & vbCrLf &
             "                     ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 145520
-        traceData(3) = 154
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 145520, 154, True})
         Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control655() As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "                         <br />" & vbCrLf & "                        ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 145778
-        traceData(3) = 59
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 145778, 59, True})
         Return literal
     End Function
 
@@ -672,13 +462,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         picture.ID = "Image5"
         picture.ImageUrl = "~/images/red-info-16.png"
         picture.ImageAlign = WebControls.ImageAlign.AbsBottom
-        Dim traceData(4) As Object
-        traceData(0) = picture
-        traceData(1) = Nothing
-        traceData(2) = 145837
-        traceData(3) = 99
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {picture, Nothing, 145837, 99, False})
         Return picture
     End Function
 End Class

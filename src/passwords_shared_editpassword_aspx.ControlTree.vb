@@ -8,18 +8,9 @@ Partial Public Class passwords_shared_editpassword_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control994() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim control As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>" & vbCrLf)
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData(4) As Object
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 188991
-        traceData(3) = 20
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {control, Nothing, 188991, 20, True})
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

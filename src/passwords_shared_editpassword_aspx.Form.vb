@@ -8,7 +8,6 @@ Partial Public Class passwords_shared_editpassword_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlform1() As System.Web.UI.HtmlControls.HtmlForm
-        Dim result As System.Web.UI.HtmlControls.HtmlForm
         Dim formCtrl As New System.Web.UI.HtmlControls.HtmlForm()
         form1 = formCtrl
         formCtrl.ID = "form1"
@@ -723,16 +722,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(startTimerButtonCtrl)
         literal993 = __BuildControl__control993()
         parser.AddParsedSubObject(literal993)
-        Dim thisPage As passwords_shared_editpassword_aspx = Me
-        Dim traceData(4) As Object
-        traceData(0) = formCtrl
-        traceData(1) = Nothing
-        traceData(2) = 45281
-        traceData(3) = 143710
-        traceData(4) = False
-        thisPage.__PageInspector_SetTraceData(traceData)
-        result = formCtrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {formCtrl, Nothing, 45281, 143710, False})
+        Return formCtrl
     End Function
 End Class
 End Namespace

@@ -11,7 +11,6 @@ Partial Public Class passwords_shared_editpassword_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField8Select() As Global.Telerik.Web.UI.RadComboBox
-        Dim result As Global.Telerik.Web.UI.RadComboBox
         Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()
         GenericField8Select = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -30,37 +29,19 @@ Partial Public Class passwords_shared_editpassword_aspx
         ctrl.OnClientFocus = "OnClientFocus"
         ctrl.OnClientItemsRequested = "onItemsRequested"
         ctrl.OnClientDropDownClosing = "onDropDownClosing"
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 111950
-        traceData(3) = 455
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 111950, 455, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control455() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 112405
-        traceData(3) = 30
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 112405, 30, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField8SelectDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         GenericField8SelectDiv = ctrl
         ctrl.ID = "GenericField8SelectDiv"
@@ -73,53 +54,26 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(childControl)
         closingLiteral = __BuildControl__control455()
         parser.AddParsedSubObject(closingLiteral)
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 111868
-        traceData(3) = 573
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 111868, 573, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control456() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & "                            <!-- Radio Buttons Field -->" & vbCrLf & "                            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 112441
-        traceData(3) = 90
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 112441, 90, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control457() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 112578
-        traceData(3) = 34
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 112578, 34, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField8Radio() As RadioButtonList
-        Dim result As RadioButtonList
         Dim ctrl As RadioButtonList = New RadioButtonList()
         GenericField8Radio = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -129,37 +83,19 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim widthTarget As RadioButtonList = ctrl
         Dim unitValue As Unit = New Unit(410.0, UnitType.Pixel)
         widthTarget.Width = unitValue
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 112612
-        traceData(3) = 177
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 112612, 177, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control458() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 112789
-        traceData(3) = 30
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 112789, 30, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField8RadioDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         GenericField8RadioDiv = ctrl
         ctrl.ID = "GenericField8RadioDiv"
@@ -172,48 +108,22 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(childControl)
         closingLiteral = __BuildControl__control458()
         parser.AddParsedSubObject(closingLiteral)
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 112531
-        traceData(3) = 294
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 112531, 294, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control459() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & "                            <!-- Date Picker Field -->" & vbCrLf & "                            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 112825
-        traceData(3) = 88
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 112825, 88, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control460() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 112981
-        traceData(3) = 34
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 112981, 34, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -223,7 +133,6 @@ Partial Public Class passwords_shared_editpassword_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField8Date() As Global.Telerik.Web.UI.RadDatePicker
-        Dim result As Global.Telerik.Web.UI.RadDatePicker
         Dim ctrl As Global.Telerik.Web.UI.RadDatePicker = New Global.Telerik.Web.UI.RadDatePicker()
         GenericField8Date = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -234,37 +143,19 @@ Partial Public Class passwords_shared_editpassword_aspx
         widthTarget.Width = unitValue
         ctrl.Skin = "Metro"
         __BuildControl__control461(ctrl.DateInput)
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 113015
-        traceData(3) = 286
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 113015, 286, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control462() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 113301
-        traceData(3) = 30
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 113301, 30, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField8DateDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         GenericField8DateDiv = ctrl
         ctrl.ID = "GenericField8DateDiv"
@@ -278,37 +169,19 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(childControl)
         closingLiteral = __BuildControl__control462()
         parser.AddParsedSubObject(closingLiteral)
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 112913
-        traceData(3) = 424
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 112913, 424, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control463() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                        </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 113337
-        traceData(3) = 98
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 113337, 98, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField8Div() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         GenericField8Div = ctrl
         ctrl.ID = "GenericField8Div"
@@ -361,89 +234,44 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(dateDiv)
         literal463 = __BuildControl__control463()
         parser.AddParsedSubObject(literal463)
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 108341
-        traceData(3) = 5100
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 108341, 5100, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control464() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & "            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 113441
-        traceData(3) = 16
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 113441, 16, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control465() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                <table cellpadding=""0"" cellspacing=""0"" border=""0"" width=""645px"">" & vbCrLf & "                    <tr>" & vbCrLf & "                        <td style=""vertical-align: top; width: 140px;"">" & vbCrLf & "                            <div style=""width: 140px;"">" & vbCrLf & "                                ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 113528
-        traceData(3) = 272
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 113528, 272, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField9Label() As Label
-        Dim result As Label
         Dim ctrl As Label = New Label()
         GenericField9Label = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField9Label"
         ctrl.Text = "Generic Field 9"
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 113800
-        traceData(3) = 85
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 113800, 85, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control466() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("*")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 113956
-        traceData(3) = 1
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 113956, 1, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField9_Required() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("span")
         GenericField9_Required = ctrl
         ctrl.ID = "GenericField9_Required"
@@ -451,53 +279,26 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim markerLiteral As LiteralControl = __BuildControl__control466()
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(markerLiteral)
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 113885
-        traceData(3) = 79
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 113885, 79, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control467() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl("</div>" & vbCrLf & "                        </td>" & vbCrLf & "                        <td style=""vertical-align: top;"">" & vbCrLf & "                            <!-- Text Field -->" & vbCrLf & "                            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 113964
-        traceData(3) = 175
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 113964, 175, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control468() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 114185
-        traceData(3) = 34
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114185, 34, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField9() As TextBox
-        Dim result As TextBox
         Dim ctrl As TextBox = New TextBox()
         GenericField9 = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -505,37 +306,19 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim widthTarget As TextBox = ctrl
         Dim unitValue As Unit = New Unit(410.0, UnitType.Pixel)
         widthTarget.Width = unitValue
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 114219
-        traceData(3) = 75
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114219, 75, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control469() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 114294
-        traceData(3) = 30
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114294, 30, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField9TextDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         GenericField9TextDiv = ctrl
         ctrl.ID = "GenericField9TextDiv"
@@ -548,53 +331,26 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(childControl)
         closingLiteral = __BuildControl__control469()
         parser.AddParsedSubObject(closingLiteral)
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 114139
-        traceData(3) = 191
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114139, 191, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control470() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & "                            <!-- Free Text Field -->" & vbCrLf & "                            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 114330
-        traceData(3) = 86
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114330, 86, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control471() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 114466
-        traceData(3) = 34
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114466, 34, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField9FreeText() As TextBox
-        Dim result As TextBox
         Dim ctrl As TextBox = New TextBox()
         GenericField9FreeText = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -607,37 +363,19 @@ Partial Public Class passwords_shared_editpassword_aspx
         heightTarget.Height = unitValue
         ctrl.TextMode = TextBoxMode.MultiLine
         ctrl.Rows = 5
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 114500
-        traceData(3) = 127
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114500, 127, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control472() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 114627
-        traceData(3) = 30
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114627, 30, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField9FreeTextDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         GenericField9FreeTextDiv = ctrl
         ctrl.ID = "GenericField9FreeTextDiv"
@@ -650,53 +388,26 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(childControl)
         closingLiteral = __BuildControl__control472()
         parser.AddParsedSubObject(closingLiteral)
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 114416
-        traceData(3) = 247
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114416, 247, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control473() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & vbCrLf & "                            <!-- Password Field -->" & vbCrLf & "                            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 114663
-        traceData(3) = 85
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114663, 85, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control474() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""width: 290px;"">" & vbCrLf & "                                            ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 114798
-        traceData(3) = 240
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114798, 240, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenericField9Password() As TextBox
-        Dim result As TextBox
         Dim ctrl As TextBox = New TextBox()
         GenericField9Password = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
@@ -708,37 +419,19 @@ Partial Public Class passwords_shared_editpassword_aspx
         ctrl.CssClass = "floatLeft"
         ctrl.AutoCompleteType = AutoCompleteType.Disabled
         CType(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 115038
-        traceData(3) = 171
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 115038, 171, False})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control475() As LiteralControl
-        Dim result As LiteralControl
         Dim ctrl As LiteralControl = New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        <td>" & vbCrLf & "                                            <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & vbCrLf & "                                                <tr>" & vbCrLf & "                                                    <td valign=""top"">" & vbCrLf & "                                                        ")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 115209
-        traceData(3) = 372
-        traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 115209, 372, True})
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlCopyClipboard11() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         CopyClipboard11 = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "multiple")
@@ -748,16 +441,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("clipValue", "")
         CType(ctrl, IAttributeAccessor).SetAttribute("commandargument", "GenericField9Password¿Filler_So_Split_Works_In_Clipboard.min.js")
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-left: 4px; margin-top: 2px;")
-        Dim page As passwords_shared_editpassword_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = ctrl
-        traceData(1) = Nothing
-        traceData(2) = 115581
-        traceData(3) = 245
-        traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
-        result = ctrl
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 115581, 245, False})
+        Return ctrl
     End Function
 
 End Class

@@ -6,13 +6,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control476() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                    </td>" & vbCrLf & "                                                    <td valign=""top"">" & vbCrLf & "                                                        ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 115826
-        __traceData(3) = 188
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 115826, 188, True})
         Return __ctrl
     End Function
 
@@ -28,26 +22,14 @@ Partial Public Class passwords_shared_editpassword_aspx
         Me.GenericField9VisibilityButton.TabIndex = CType(101, Short)
         Me.GenericField9VisibilityButton.CausesValidation = False
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "margin-top: 2px; margin-left: 4px;")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 116014
-        __traceData(3) = 229
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 116014, 229, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control477() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;</td>" & vbCrLf & "                                                    <td valign=""top"">" & vbCrLf & "                                                        ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 116243
-        __traceData(3) = 140
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 116243, 140, True})
         Return __ctrl
     End Function
 
@@ -63,26 +45,14 @@ Partial Public Class passwords_shared_editpassword_aspx
         Me.GenericField9GeneratePasswordButton.TabIndex = CType(101, Short)
         Me.GenericField9GeneratePasswordButton.CausesValidation = False
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "margin-left: 5px;")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 116383
-        __traceData(3) = 225
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 116383, 225, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control478() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;</td>" & vbCrLf & "                                                </tr>" & vbCrLf & "                                            </table>" & vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </table>" & vbCrLf & "                            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 116608
-        __traceData(3) = 282
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 116608, 282, True})
         Return __ctrl
     End Function
 
@@ -129,39 +99,21 @@ Partial Public Class passwords_shared_editpassword_aspx
         __ctrl9 = Me.__BuildControl__control478
         __parser.AddParsedSubObject(__ctrl9)
 
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 114748
-        __traceData(3) = 2148
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 114748, 2148, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control479() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Select List Field -->" & vbCrLf & "                            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 116896
-        __traceData(3) = 88
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 116896, 88, True})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control480() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 117032
-        __traceData(3) = 34
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 117032, 34, True})
         Return __ctrl
     End Function
 
@@ -182,26 +134,14 @@ Partial Public Class passwords_shared_editpassword_aspx
         Me.GenericField9Select.OnClientFocus = "OnClientFocus"
         Me.GenericField9Select.OnClientItemsRequested = "onItemsRequested"
         Me.GenericField9Select.OnClientDropDownClosing = "onDropDownClosing"
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 117066
-        __traceData(3) = 455
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 117066, 455, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control481() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 117521
-        __traceData(3) = 30
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 117521, 30, True})
         Return __ctrl
     End Function
 
@@ -224,39 +164,21 @@ Partial Public Class passwords_shared_editpassword_aspx
         __ctrl3 = Me.__BuildControl__control481
         __parser.AddParsedSubObject(__ctrl3)
 
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 116984
-        __traceData(3) = 573
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 116984, 573, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control482() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Radio Buttons Field -->" & vbCrLf & "                            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 117557
-        __traceData(3) = 90
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 117557, 90, True})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control483() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 117694
-        __traceData(3) = 34
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 117694, 34, True})
         Return __ctrl
     End Function
 
@@ -270,26 +192,14 @@ Partial Public Class passwords_shared_editpassword_aspx
         Me.GenericField9Radio.RepeatDirection = System.Web.UI.WebControls.RepeatDirection.Horizontal
         Me.GenericField9Radio.RepeatLayout = System.Web.UI.WebControls.RepeatLayout.Flow
         Me.GenericField9Radio.Width = New System.Web.UI.WebControls.Unit(410, System.Web.UI.WebControls.UnitType.Pixel)
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 117728
-        __traceData(3) = 177
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 117728, 177, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control484() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 117905
-        __traceData(3) = 30
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 117905, 30, True})
         Return __ctrl
     End Function
 
@@ -312,39 +222,21 @@ Partial Public Class passwords_shared_editpassword_aspx
         __ctrl3 = Me.__BuildControl__control484
         __parser.AddParsedSubObject(__ctrl3)
 
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 117647
-        __traceData(3) = 294
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 117647, 294, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control485() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Date Picker Field -->" & vbCrLf & "                            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 117941
-        __traceData(3) = 88
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 117941, 88, True})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control486() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 118097
-        __traceData(3) = 34
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 118097, 34, True})
         Return __ctrl
     End Function
 
@@ -364,26 +256,14 @@ Partial Public Class passwords_shared_editpassword_aspx
         Me.GenericField9Date.Width = New System.Web.UI.WebControls.Unit(440, System.Web.UI.WebControls.UnitType.Pixel)
         Me.GenericField9Date.Skin = "Metro"
         __BuildControl__control487(Me.GenericField9Date.DateInput)
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 118131
-        __traceData(3) = 286
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 118131, 286, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control488() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 118417
-        __traceData(3) = 30
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 118417, 30, True})
         Return __ctrl
     End Function
 
@@ -407,26 +287,14 @@ Partial Public Class passwords_shared_editpassword_aspx
         __ctrl3 = Me.__BuildControl__control488
         __parser.AddParsedSubObject(__ctrl3)
 
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 118029
-        __traceData(3) = 424
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 118029, 424, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control489() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                        </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 118453
-        __traceData(3) = 98
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 118453, 98, True})
         Return __ctrl
     End Function
 
@@ -502,39 +370,21 @@ Partial Public Class passwords_shared_editpassword_aspx
         __ctrl16 = Me.__BuildControl__control489
         __parser.AddParsedSubObject(__ctrl16)
 
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 113457
-        __traceData(3) = 5100
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 113457, 5100, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control490() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 118557
-        __traceData(3) = 16
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 118557, 16, True})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control491() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                <table cellpadding=""0"" cellspacing=""0"" border=""0"" width=""645px"">" & vbCrLf & "                    <tr>" & vbCrLf & "                        <td style=""vertical-align: top; width: 140px;"">" & vbCrLf & "                            <div style=""width: 140px;"">" & vbCrLf & "                                ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 118645
-        __traceData(3) = 272
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 118645, 272, True})
         Return __ctrl
     End Function
 
@@ -546,26 +396,14 @@ Partial Public Class passwords_shared_editpassword_aspx
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         Me.GenericField10Label.ID = "GenericField10Label"
         Me.GenericField10Label.Text = "Generic Field 10"
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 118917
-        __traceData(3) = 87
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 118917, 87, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control492() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("*")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 119076
-        __traceData(3) = 1
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 119076, 1, True})
         Return __ctrl
     End Function
 
@@ -581,39 +419,21 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
         __parser.AddParsedSubObject(__ctrl1)
 
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 119004
-        __traceData(3) = 80
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 119004, 80, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control493() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("</div>" & vbCrLf & "                        </td>" & vbCrLf & "                        <td style=""vertical-align: top;"">" & vbCrLf & "                            <!-- Text Field -->" & vbCrLf & "                            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 119084
-        __traceData(3) = 175
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 119084, 175, True})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control494() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 119306
-        __traceData(3) = 34
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 119306, 34, True})
         Return __ctrl
     End Function
 
@@ -625,26 +445,14 @@ Partial Public Class passwords_shared_editpassword_aspx
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         Me.GenericField10.ID = "GenericField10"
         Me.GenericField10.Width = New System.Web.UI.WebControls.Unit(410, System.Web.UI.WebControls.UnitType.Pixel)
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 119340
-        __traceData(3) = 76
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 119340, 76, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control495() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 119416
-        __traceData(3) = 30
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 119416, 30, True})
         Return __ctrl
     End Function
 
@@ -667,39 +475,21 @@ Partial Public Class passwords_shared_editpassword_aspx
         __ctrl3 = Me.__BuildControl__control495
         __parser.AddParsedSubObject(__ctrl3)
 
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 119259
-        __traceData(3) = 193
-        __traceData(4) = False
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 119259, 193, False})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control496() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Free Text Field -->" & vbCrLf & "                            ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 119452
-        __traceData(3) = 86
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 119452, 86, True})
         Return __ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control497() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
-        Dim __traceData As Object() = New Object(4) {}
-        __traceData(0) = __ctrl
-        __traceData(1) = Nothing
-        __traceData(2) = 119589
-        __traceData(3) = 34
-        __traceData(4) = True
-        Me.__PageInspector_SetTraceData(__traceData)
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 119589, 34, True})
         Return __ctrl
     End Function
 

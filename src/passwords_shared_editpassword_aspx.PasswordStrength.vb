@@ -11,42 +11,25 @@ Partial Public Class passwords_shared_editpassword_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabel1() As Label
-        Dim result As Label
         Dim label As New Label()
         Label1 = label
         label.ApplyStyleSheetSkin(Me)
         label.ID = "Label1"
         label.Text = "Password Strength"
         label.Height = New Unit(27.0R, UnitType.Pixel)
-        Dim traceData(4) As Object
-        traceData(0) = label
-        traceData(1) = Nothing
-        traceData(2) = 130378
-        traceData(3) = 87
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = label
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {label, Nothing, 130378, 87, False})
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control559() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl("</div>" & vbCrLf & "                ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 130465
-        traceData(3) = 24
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 130465, 24, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlMainPasswordStrengthImage() As Image
-        Dim result As Image
         Dim img As New Image()
         MainPasswordStrengthImage = img
         img.ApplyStyleSheetSkin(Me)
@@ -54,35 +37,19 @@ Partial Public Class passwords_shared_editpassword_aspx
         img.ImageUrl = "~/images/pstrength0_l.png"
         img.ImageAlign = ImageAlign.AbsMiddle
         DirectCast(img, IAttributeAccessor).SetAttribute("CausesValidation", "false")
-        Dim traceData(4) As Object
-        traceData(0) = img
-        traceData(1) = Nothing
-        traceData(2) = 130489
-        traceData(3) = 143
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = img
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {img, Nothing, 130489, 143, False})
+        Return img
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control560() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "                ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 130632
-        traceData(3) = 18
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 130632, 18, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPasswordStrength() As Global.AjaxControlToolkit.PasswordStrength
-        Dim result As Global.AjaxControlToolkit.PasswordStrength
         Dim extender As New Global.AjaxControlToolkit.PasswordStrength()
         PasswordStrength = extender
         extender.ApplyStyleSheetSkin(Me)
@@ -95,35 +62,19 @@ Partial Public Class passwords_shared_editpassword_aspx
         extender.TargetControlID = "Password"
         extender.StrengthStyles = "passwordStrength1;passwordStrength2;passwordStrength3;passwordStrength4;passwordStrength5"
         extender.TextStrengthDescriptions = ";;;;"
-        Dim traceData(4) As Object
-        traceData(0) = extender
-        traceData(1) = Nothing
-        traceData(2) = 130650
-        traceData(3) = 532
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = extender
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {extender, Nothing, 130650, 532, False})
+        Return extender
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control561() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "            ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 131182
-        traceData(3) = 14
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 131182, 14, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPasswordStrengthDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As New HtmlGenericControl("div")
         PasswordStrengthDiv = div
         div.ID = "PasswordStrengthDiv"
@@ -149,85 +100,45 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(strengthExtender)
         closeLiteral = __BuildControl__control561()
         parser.AddParsedSubObject(closeLiteral)
-        Dim traceData(4) As Object
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 130199
-        traceData(3) = 1003
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 130199, 1003, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control562() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl("            " & vbCrLf & vbCrLf & "            ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 131202
-        traceData(3) = 28
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 131202, 28, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control563() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "                <div style=""float: left; width: 130px; height: 27px;"">")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 131341
-        traceData(3) = 72
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 131341, 72, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabel12() As Label
-        Dim result As Label
         Dim label As New Label()
         Label12 = label
         label.ApplyStyleSheetSkin(Me)
         label.ID = "Label12"
         label.Text = "Compliance Strength"
         label.Height = New Unit(27.0R, UnitType.Pixel)
-        Dim traceData(4) As Object
-        traceData(0) = label
-        traceData(1) = Nothing
-        traceData(2) = 131413
-        traceData(3) = 90
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = label
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {label, Nothing, 131413, 90, False})
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control564() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl("</div>" & vbCrLf & "                ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 131503
-        traceData(3) = 24
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 131503, 24, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPasswordComplianceStrengthImage() As Image
-        Dim result As Image
         Dim img As New Image()
         PasswordComplianceStrengthImage = img
         img.ApplyStyleSheetSkin(Me)
@@ -236,35 +147,19 @@ Partial Public Class passwords_shared_editpassword_aspx
         img.ImageAlign = ImageAlign.AbsMiddle
         DirectCast(img, IAttributeAccessor).SetAttribute("CausesValidation", "false")
         DirectCast(img, IAttributeAccessor).SetAttribute("style", "float: left;")
-        Dim traceData(4) As Object
-        traceData(0) = img
-        traceData(1) = Nothing
-        traceData(2) = 131527
-        traceData(3) = 171
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = img
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {img, Nothing, 131527, 171, False})
+        Return img
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control565() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl("                         " & vbCrLf & "            ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 131698
-        traceData(3) = 39
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 131698, 39, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPasswordComplianceStrengthDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As New HtmlGenericControl("div")
         PasswordComplianceStrengthDiv = div
         div.ID = "PasswordComplianceStrengthDiv"
@@ -284,65 +179,33 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(complianceImage)
         closeLiteral = __BuildControl__control565()
         parser.AddParsedSubObject(closeLiteral)
-        Dim traceData(4) As Object
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 131230
-        traceData(3) = 513
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 131230, 513, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control566() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl("   " & vbCrLf & "                   " & vbCrLf & "            ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 131743
-        traceData(3) = 38
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 131743, 38, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control567() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "                <div style=""color: #f08500; float: left;"">")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 131895
-        traceData(3) = 60
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 131895, 60, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control568() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl("Strength Status:&nbsp;")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 132001
-        traceData(3) = 22
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 132001, 22, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlStrengthStatus() As Label
-        Dim result As Label
         Dim label As New Label()
         StrengthStatus = label
         label.ApplyStyleSheetSkin(Me)
@@ -350,101 +213,53 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim textLiteral As LiteralControl = __BuildControl__control568()
         Dim parser As IParserAccessor = label
         parser.AddParsedSubObject(textLiteral)
-        Dim traceData(4) As Object
-        traceData(0) = label
-        traceData(1) = Nothing
-        traceData(2) = 131955
-        traceData(3) = 80
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = label
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {label, Nothing, 131955, 80, False})
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control569() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl("</div>")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 132035
-        traceData(3) = 6
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 132035, 6, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlStrengthHelpLabel() As Label
-        Dim result As Label
         Dim label As New Label()
         StrengthHelpLabel = label
         label.ApplyStyleSheetSkin(Me)
         label.ID = "StrengthHelpLabel"
-        Dim traceData(4) As Object
-        traceData(0) = label
-        traceData(1) = Nothing
-        traceData(2) = 132041
-        traceData(3) = 61
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = label
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {label, Nothing, 132041, 61, False})
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control570() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "                ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 132102
-        traceData(3) = 18
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 132102, 18, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlBadPasswordLabel() As Label
-        Dim result As Label
         Dim label As New Label()
         BadPasswordLabel = label
         label.ApplyStyleSheetSkin(Me)
         label.ID = "BadPasswordLabel"
-        Dim traceData(4) As Object
-        traceData(0) = label
-        traceData(1) = Nothing
-        traceData(2) = 132120
-        traceData(3) = 60
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = label
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {label, Nothing, 132120, 60, False})
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control571() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "            ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 132180
-        traceData(3) = 14
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 132180, 14, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlStrengthStatusDiv() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As New HtmlGenericControl("div")
         StrengthStatusDiv = div
         div.ID = "StrengthStatusDiv"
@@ -470,35 +285,19 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(badLabel)
         closeLiteral = __BuildControl__control571()
         parser.AddParsedSubObject(closeLiteral)
-        Dim traceData(4) As Object
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 131781
-        traceData(3) = 419
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 131781, 419, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control572() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & vbCrLf & "            ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 132200
-        traceData(3) = 16
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 132200, 16, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlPasswordPanel() As Global.Telerik.Web.UI.RadAjaxPanel
-        Dim result As Global.Telerik.Web.UI.RadAjaxPanel
         Dim panel As New Global.Telerik.Web.UI.RadAjaxPanel()
         PasswordPanel = panel
         panel.ApplyStyleSheetSkin(Me)
@@ -548,133 +347,69 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(statusDiv)
         afterStatus = __BuildControl__control572()
         parser.AddParsedSubObject(afterStatus)
-        Dim traceData(4) As Object
-        traceData(0) = panel
-        traceData(1) = Nothing
-        traceData(2) = 125617
-        traceData(3) = 6622
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = panel
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {panel, Nothing, 125617, 6622, False})
+        Return panel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control573() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & vbCrLf & "            ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 132239
-        traceData(3) = 16
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 132239, 16, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlline2() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As New HtmlGenericControl("div")
         line2 = div
         div.ID = "line2"
         DirectCast(div, IAttributeAccessor).SetAttribute("class", "line")
         DirectCast(div, IAttributeAccessor).SetAttribute("style", "float: left; width: 610px; position: relative; margin-top: 10px; margin-bottom: 15px;")
-        Dim traceData(4) As Object
-        traceData(0) = div
-        traceData(1) = Nothing
-        traceData(2) = 132255
-        traceData(3) = 144
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = div
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 132255, 144, False})
+        Return div
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control574() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & vbCrLf & "            ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 132399
-        traceData(3) = 16
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 132399, 16, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control575() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl(vbCrLf & "                " & vbCrLf & "                <fieldset style=""height: 100%; width: 635px;"">" & vbCrLf & "                    <legend class=""title"">")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 132459
-        traceData(3) = 126
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 132459, 126, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlImage6() As Image
-        Dim result As Image
         Dim img As New Image()
         Image6 = img
         img.ApplyStyleSheetSkin(Me)
         img.ID = "Image6"
         img.ImageUrl = "~/images/onetimepasswords.png"
-        Dim traceData(4) As Object
-        traceData(0) = img
-        traceData(1) = Nothing
-        traceData(2) = 132585
-        traceData(3) = 81
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = img
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {img, Nothing, 132585, 81, False})
+        Return img
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control576() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl("&nbsp;")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 132666
-        traceData(3) = 6
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 132666, 6, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control577() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl("One-Time Password Authenticator")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 132728
-        traceData(3) = 31
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 132728, 31, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabel22() As Label
-        Dim result As Label
         Dim label As New Label()
         Label22 = label
         label.ApplyStyleSheetSkin(Me)
@@ -688,50 +423,26 @@ Partial Public Class passwords_shared_editpassword_aspx
         textLiteral = __BuildControl__control577()
         parser = label
         parser.AddParsedSubObject(textLiteral)
-        Dim traceData(4) As Object
-        traceData(0) = label
-        traceData(1) = Nothing
-        traceData(2) = 132672
-        traceData(3) = 99
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = label
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {label, Nothing, 132672, 99, False})
+        Return label
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control578() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl("</legend>" & vbCrLf & vbCrLf & "                <table cellpadding=""0"" cellspacing=""0"" border=""0"" style=""width: 635px;"">" & vbCrLf & "                    <tr>" & vbCrLf & "                        <td style=""width: 140px; height: 30px;"">  " & vbCrLf & "                            ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 132771
-        traceData(3) = 225
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 132771, 225, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control579() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As New LiteralControl("Issuer")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 133049
-        traceData(3) = 6
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 133049, 6, True})
+        Return literal
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlLabel19() As Label
-        Dim result As Label
         Dim label As New Label()
         Label19 = label
         label.ApplyStyleSheetSkin(Me)
@@ -740,15 +451,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim textLiteral As LiteralControl = __BuildControl__control579()
         Dim parser As IParserAccessor = label
         parser.AddParsedSubObject(textLiteral)
-        Dim traceData(4) As Object
-        traceData(0) = label
-        traceData(1) = Nothing
-        traceData(2) = 132996
-        traceData(3) = 71
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
-        result = label
-        Return result
+        Me.__PageInspector_SetTraceData(New Object() {label, Nothing, 132996, 71, False})
+        Return label
     End Function
 
 End Class

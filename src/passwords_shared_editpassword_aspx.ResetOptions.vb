@@ -8,13 +8,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "59"
             item.Value = "59"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 160505
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 160505, 48, False})
             Return item
         End Function
 
@@ -95,26 +89,14 @@ Namespace ASP
             combo.DropDownWidth = size
             combo.DropDownCssClass = "multipleRowsColumns"
             __BuildControl__control701(combo.Items)
-            Dim traceData(4) As Object
-            traceData(0) = combo
-            traceData(1) = Nothing
-            traceData(2) = 154471
-            traceData(3) = 6200
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 154471, 6200, False})
             Return combo
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control762() As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf & "                                &nbsp;Minute, and add" & vbCrLf & "                                ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 160671
-            traceData(3) = 89
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 160671, 89, True})
             Return literal
         End Function
 
@@ -128,26 +110,14 @@ Namespace ASP
             textBox.Width = size
             textBox.MaxLength = 255
             textBox.Text = "90"
-            Dim traceData(4) As Object
-            traceData(0) = textBox
-            traceData(1) = Nothing
-            traceData(2) = 160760
-            traceData(3) = 106
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {textBox, Nothing, 160760, 106, False})
             Return textBox
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control763() As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf & "                                Days to the Expiry Date" & vbCrLf & "                            </div>" & vbCrLf & "                        </div>" & vbCrLf & "                           " & vbCrLf & "                        ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 160866
-            traceData(3) = 180
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 160866, 180, True})
             Return literal
         End Function
 
@@ -184,26 +154,14 @@ Namespace ASP
             parser.AddParsedSubObject(daysTextBox)
             endLiteral = __BuildControl__control763()
             parser.AddParsedSubObject(endLiteral)
-            Dim traceData(4) As Object
-            traceData(0) = div
-            traceData(1) = Nothing
-            traceData(2) = 151486
-            traceData(3) = 9566
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {div, Nothing, 151486, 9566, False})
             Return div
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control764() As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf & "                    </div>" & vbCrLf & "                </fieldset>" & vbCrLf & "            </div>" & vbCrLf & "        ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 161052
-            traceData(3) = 87
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 161052, 87, True})
             Return literal
         End Function
 
@@ -253,52 +211,28 @@ Namespace ASP
             parser.AddParsedSubObject(scheduleDiv)
             endLiteral = __BuildControl__control764()
             parser.AddParsedSubObject(endLiteral)
-            Dim traceData(4) As Object
-            traceData(0) = pageView
-            traceData(1) = Nothing
-            traceData(2) = 147535
-            traceData(3) = 13626
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {pageView, Nothing, 147535, 13626, False})
             Return pageView
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control765() As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf & "        <!-- End of Reset Options Tab -->  " & vbCrLf & "        " & vbCrLf & "        <!-- Beginning of Validation Schedule Tab -->" & vbCrLf & "        ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 161161
-            traceData(3) = 120
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 161161, 120, True})
             Return literal
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control766() As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf & "           <div id=""PasswordValidationDiv"" style=""padding-left: 12px; padding-right: 7px; padding-top: 5px;"">" & vbCrLf & vbCrLf & "                 <fieldset style=""width: 645px;"">" & vbCrLf & "                    <legend>Heartbeat Validation Options</legend>" & vbCrLf & "                    <div style=""padding: 5px;"">" & vbCrLf & "                        Select the <strong>Password Validation Script</strong> to use for the Heartbeat verification, and what schedule you would like to use to validate the password is correct:<br /><br />" & vbCrLf & vbCrLf & "                        ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 161411
-            traceData(3) = 516
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 161411, 516, True})
             Return literal
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control767() As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf & "                            ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 161972
-            traceData(3) = 30
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 161972, 30, True})
             Return literal
         End Function
 
@@ -309,13 +243,7 @@ Namespace ASP
             item.Text = "-- Select Validation Script --"
             item.Font.Italic = True
             item.Value = "0"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 162320
-            traceData(3) = 94
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 162320, 94, False})
             Return item
         End Function
 
@@ -344,26 +272,14 @@ Namespace ASP
             combo.AllowCustomText = False
             combo.MarkFirstMatch = False
             __BuildControl__control768(combo.Items)
-            Dim traceData(4) As Object
-            traceData(0) = combo
-            traceData(1) = Nothing
-            traceData(2) = 162002
-            traceData(3) = 506
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 162002, 506, False})
             Return combo
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control770() As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf & "                           " & vbCrLf & "                            <br /><br />" & vbCrLf & "                            ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 162508
-            traceData(3) = 101
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 162508, 101, True})
             Return literal
         End Function
 
@@ -375,26 +291,14 @@ Namespace ASP
             checkBox.ID = "ValidatewithPrivAccount"
             checkBox.AutoPostBack = False
             DirectCast(checkBox, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "float: left;")
-            Dim traceData(4) As Object
-            traceData(0) = checkBox
-            traceData(1) = Nothing
-            traceData(2) = 162609
-            traceData(3) = 102
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {checkBox, Nothing, 162609, 102, False})
             Return checkBox
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control771() As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl("&nbsp;Use the Privileged Account Credential selected on the 'Reset Options' tab to perform the authentication for this validation (only used for Linux accounts if required):" & vbCrLf & vbCrLf & "                            <br /><br />" & vbCrLf & "                            <strong>Validate Password every day at:</strong>" & vbCrLf & "                            <div style=""padding-top: 3px;"">" & vbCrLf & "                                ")
-            Dim traceData(4) As Object
-            traceData(0) = literal
-            traceData(1) = Nothing
-            traceData(2) = 162711
-            traceData(3) = 390
-            traceData(4) = True
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 162711, 390, True})
             Return literal
         End Function
 
@@ -404,13 +308,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "00"
             item.Value = "00"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 163336
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 163336, 48, False})
             Return item
         End Function
 
@@ -420,13 +318,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "01"
             item.Value = "01"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 163426
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 163426, 48, False})
             Return item
         End Function
 
@@ -436,13 +328,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "02"
             item.Value = "02"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 163516
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 163516, 48, False})
             Return item
         End Function
 
@@ -452,13 +338,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "03"
             item.Value = "03"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 163606
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 163606, 48, False})
             Return item
         End Function
 
@@ -468,13 +348,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "04"
             item.Value = "04"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 163696
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 163696, 48, False})
             Return item
         End Function
 
@@ -484,13 +358,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "05"
             item.Value = "05"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 163786
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 163786, 48, False})
             Return item
         End Function
 
@@ -500,13 +368,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "06"
             item.Value = "06"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 163876
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 163876, 48, False})
             Return item
         End Function
 
@@ -516,13 +378,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "07"
             item.Value = "07"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 163966
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 163966, 48, False})
             Return item
         End Function
 
@@ -532,13 +388,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "08"
             item.Value = "08"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 164056
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 164056, 48, False})
             Return item
         End Function
 
@@ -548,13 +398,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "09"
             item.Value = "09"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 164146
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 164146, 48, False})
             Return item
         End Function
 
@@ -564,13 +408,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "10"
             item.Value = "10"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 164236
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 164236, 48, False})
             Return item
         End Function
 
@@ -580,13 +418,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "11"
             item.Value = "11"
-            Dim traceData(4) As Object
-            traceData(0) = item
-            traceData(1) = Nothing
-            traceData(2) = 164326
-            traceData(3) = 48
-            traceData(4) = False
-            Me.__PageInspector_SetTraceData(traceData)
+            Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 164326, 48, False})
             Return item
         End Function
 
