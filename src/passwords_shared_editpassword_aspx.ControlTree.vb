@@ -62,8 +62,7 @@ Private Sub New()
 End Sub
 
 Public Shared Function Create_ASP_passwords_shared_editpassword_aspx() As Object
-Dim page As Object = New ASP.passwords_shared_editpassword_aspx()
-Return page
+Return New ASP.passwords_shared_editpassword_aspx()
 End Function
 End Class
 End Namespace

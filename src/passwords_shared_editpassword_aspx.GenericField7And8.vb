@@ -8,14 +8,12 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField7Date() As Global.Telerik.Web.UI.RadDatePicker
         Dim ctrl As Global.Telerik.Web.UI.RadDatePicker
-        Dim fieldCtrl As Global.Telerik.Web.UI.RadDatePicker
 
         ctrl = New Global.Telerik.Web.UI.RadDatePicker
         Me.GenericField7Date = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField7Date"
+        ctrl.ID = "GenericField7Date"
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: middle;")
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(440R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.Skin = "Metro"
@@ -39,15 +37,12 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField7DateDiv() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.GenericField7DateDiv = ctrl
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField7DateDiv"
+        ctrl.ID = "GenericField7DateDiv"
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 440px;")
-        'Begin BuildControlTree
 
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
 
@@ -56,7 +51,6 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(__BuildControlGenericField7Date())
 
         parser.AddParsedSubObject(__BuildControl__control436())
-        'End BuildControlTree
 
         __PageInspector_SetTraceData(ctrl, Nothing, 107797, 424, False)
         Return ctrl
@@ -76,15 +70,12 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField7Div() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.GenericField7Div = ctrl
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField7Div"
+        ctrl.ID = "GenericField7Div"
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-bottom: 5px;")
-        'Begin BuildControlTree
 
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
 
@@ -119,7 +110,6 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(__BuildControlGenericField7DateDiv())
 
         parser.AddParsedSubObject(__BuildControl__control437())
-        'End BuildControlTree
 
         __PageInspector_SetTraceData(ctrl, Nothing, 103226, 5099, False)
         Return ctrl
@@ -148,14 +138,12 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField8Label() As Global.System.Web.UI.WebControls.Label
         Dim ctrl As Global.System.Web.UI.WebControls.Label
-        Dim fieldCtrl As Global.System.Web.UI.WebControls.Label
 
         ctrl = New Global.System.Web.UI.WebControls.Label
         Me.GenericField8Label = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField8Label"
+        ctrl.ID = "GenericField8Label"
         ctrl.Text = "Generic Field 8"
 
         __PageInspector_SetTraceData(ctrl, Nothing, 108684, 85, False)
@@ -176,20 +164,16 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField8_Required() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("span")
         Me.GenericField8_Required = ctrl
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField8_Required"
+        ctrl.ID = "GenericField8_Required"
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "requiredField")
-        'Begin BuildControlTree
 
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
 
         parser.AddParsedSubObject(__BuildControl__control440())
-        'End BuildControlTree
 
         __PageInspector_SetTraceData(ctrl, Nothing, 108769, 79, False)
         Return ctrl
@@ -218,14 +202,12 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField8() As Global.System.Web.UI.WebControls.TextBox
         Dim ctrl As Global.System.Web.UI.WebControls.TextBox
-        Dim fieldCtrl As Global.System.Web.UI.WebControls.TextBox
 
         ctrl = New Global.System.Web.UI.WebControls.TextBox
         Me.GenericField8 = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField8"
+        ctrl.ID = "GenericField8"
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(410R, Global.System.Web.UI.WebControls.UnitType.Pixel)
 
         __PageInspector_SetTraceData(ctrl, Nothing, 109103, 75, False)
@@ -246,14 +228,11 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField8TextDiv() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.GenericField8TextDiv = ctrl
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField8TextDiv"
-        'Begin BuildControlTree
+        ctrl.ID = "GenericField8TextDiv"
 
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
 
@@ -262,7 +241,6 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(__BuildControlGenericField8())
 
         parser.AddParsedSubObject(__BuildControl__control443())
-        'End BuildControlTree
 
         __PageInspector_SetTraceData(ctrl, Nothing, 109023, 191, False)
         Return ctrl
@@ -291,14 +269,12 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField8FreeText() As Global.System.Web.UI.WebControls.TextBox
         Dim ctrl As Global.System.Web.UI.WebControls.TextBox
-        Dim fieldCtrl As Global.System.Web.UI.WebControls.TextBox
 
         ctrl = New Global.System.Web.UI.WebControls.TextBox
         Me.GenericField8FreeText = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField8FreeText"
+        ctrl.ID = "GenericField8FreeText"
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(408R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.Height = New Global.System.Web.UI.WebControls.Unit(75R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.TextMode = Global.System.Web.UI.WebControls.TextBoxMode.MultiLine
@@ -322,14 +298,11 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField8FreeTextDiv() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.GenericField8FreeTextDiv = ctrl
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField8FreeTextDiv"
-        'Begin BuildControlTree
+        ctrl.ID = "GenericField8FreeTextDiv"
 
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
 
@@ -338,7 +311,6 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(__BuildControlGenericField8FreeText())
 
         parser.AddParsedSubObject(__BuildControl__control446())
-        'End BuildControlTree
 
         __PageInspector_SetTraceData(ctrl, Nothing, 109300, 247, False)
         Return ctrl
@@ -367,14 +339,12 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField8Password() As Global.System.Web.UI.WebControls.TextBox
         Dim ctrl As Global.System.Web.UI.WebControls.TextBox
-        Dim fieldCtrl As Global.System.Web.UI.WebControls.TextBox
 
         ctrl = New Global.System.Web.UI.WebControls.TextBox
         Me.GenericField8Password = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField8Password"
+        ctrl.ID = "GenericField8Password"
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(410R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.TextMode = Global.System.Web.UI.WebControls.TextBoxMode.Password
         ctrl.CssClass = "floatLeft"
@@ -399,14 +369,12 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlCopyClipboard10() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.CopyClipboard10 = ctrl
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "multiple")
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "CopyClipboard10"
+        ctrl.ID = "CopyClipboard10"
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("passwordvalue", "")
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", "Copy to clipboard")
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("clipValue", "")
@@ -431,14 +399,12 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField8VisibilityButton() As Global.System.Web.UI.WebControls.ImageButton
         Dim ctrl As Global.System.Web.UI.WebControls.ImageButton
-        Dim fieldCtrl As Global.System.Web.UI.WebControls.ImageButton
 
         ctrl = New Global.System.Web.UI.WebControls.ImageButton
         Me.GenericField8VisibilityButton = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField8VisibilityButton"
+        ctrl.ID = "GenericField8VisibilityButton"
         ctrl.ImageUrl = "~/images/zoomin.png"
         ctrl.ToolTip = "Click to toggle password visibility"
         ctrl.TabIndex = 101S
@@ -463,14 +429,12 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField8GeneratePasswordButton() As Global.System.Web.UI.WebControls.ImageButton
         Dim ctrl As Global.System.Web.UI.WebControls.ImageButton
-        Dim fieldCtrl As Global.System.Web.UI.WebControls.ImageButton
 
         ctrl = New Global.System.Web.UI.WebControls.ImageButton
         Me.GenericField8GeneratePasswordButton = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField8GeneratePasswordButton"
+        ctrl.ID = "GenericField8GeneratePasswordButton"
         ctrl.ImageUrl = "~/images/generatepassword.png"
         ctrl.ToolTip = "Click to generate a new password"
         ctrl.TabIndex = 101S
@@ -495,14 +459,11 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlGenericField8PasswordDiv() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim fieldCtrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.GenericField8PasswordDiv = ctrl
 
-        fieldCtrl = ctrl
-        fieldCtrl.ID = "GenericField8PasswordDiv"
-        'Begin BuildControlTree
+        ctrl.ID = "GenericField8PasswordDiv"
 
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
 
@@ -523,7 +484,6 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(__BuildControlGenericField8GeneratePasswordButton())
 
         parser.AddParsedSubObject(__BuildControl__control452())
-        'End BuildControlTree
 
         __PageInspector_SetTraceData(ctrl, Nothing, 109632, 2148, False)
         Return ctrl

@@ -17,12 +17,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         ctrl.ID = "GenericField8Select"
         ctrl.Skin = "Metro"
         ctrl.CausesValidation = False
-        Dim widthTarget As Global.Telerik.Web.UI.RadComboBox = ctrl
-        Dim unitValue As Unit = New Unit(414.0, UnitType.Pixel)
-        widthTarget.Width = unitValue
-        Dim heightTarget As Global.Telerik.Web.UI.RadComboBox = ctrl
-        unitValue = New Unit(220.0, UnitType.Pixel)
-        heightTarget.MaxHeight = unitValue
+        ctrl.Width = New Unit(414.0, UnitType.Pixel)
+        ctrl.MaxHeight = New Unit(220.0, UnitType.Pixel)
         ctrl.Filter = Global.Telerik.Web.UI.RadComboBoxFilter.Contains
         ctrl.AllowCustomText = False
         ctrl.MarkFirstMatch = False
@@ -80,9 +76,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         ctrl.ID = "GenericField8Radio"
         ctrl.RepeatDirection = RepeatDirection.Horizontal
         ctrl.RepeatLayout = RepeatLayout.Flow
-        Dim widthTarget As RadioButtonList = ctrl
-        Dim unitValue As Unit = New Unit(410.0, UnitType.Pixel)
-        widthTarget.Width = unitValue
+        ctrl.Width = New Unit(410.0, UnitType.Pixel)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 112612, 177, False})
         Return ctrl
     End Function
@@ -138,9 +132,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField8Date"
         CType(ctrl, IAttributeAccessor).SetAttribute("Style", "vertical-align: middle;")
-        Dim widthTarget As Global.Telerik.Web.UI.RadDatePicker = ctrl
-        Dim unitValue As Unit = New Unit(440.0, UnitType.Pixel)
-        widthTarget.Width = unitValue
+        ctrl.Width = New Unit(440.0, UnitType.Pixel)
         ctrl.Skin = "Metro"
         __BuildControl__control461(ctrl.DateInput)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 113015, 286, False})
@@ -303,9 +295,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         GenericField9 = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField9"
-        Dim widthTarget As TextBox = ctrl
-        Dim unitValue As Unit = New Unit(410.0, UnitType.Pixel)
-        widthTarget.Width = unitValue
+        ctrl.Width = New Unit(410.0, UnitType.Pixel)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114219, 75, False})
         Return ctrl
     End Function
@@ -355,12 +345,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         GenericField9FreeText = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField9FreeText"
-        Dim widthTarget As TextBox = ctrl
-        Dim unitValue As Unit = New Unit(408.0, UnitType.Pixel)
-        widthTarget.Width = unitValue
-        Dim heightTarget As TextBox = ctrl
-        unitValue = New Unit(75.0, UnitType.Pixel)
-        heightTarget.Height = unitValue
+        ctrl.Width = New Unit(408.0, UnitType.Pixel)
+        ctrl.Height = New Unit(75.0, UnitType.Pixel)
         ctrl.TextMode = TextBoxMode.MultiLine
         ctrl.Rows = 5
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 114500, 127, False})
@@ -412,9 +398,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         GenericField9Password = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField9Password"
-        Dim widthTarget As TextBox = ctrl
-        Dim unitValue As Unit = New Unit(410.0, UnitType.Pixel)
-        widthTarget.Width = unitValue
+        ctrl.Width = New Unit(410.0, UnitType.Pixel)
         ctrl.TextMode = TextBoxMode.Password
         ctrl.CssClass = "floatLeft"
         ctrl.AutoCompleteType = AutoCompleteType.Disabled
