@@ -21,10 +21,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control656() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(vbCrLf & "                        &nbsp;Only Administrators of this Password List are able to change these settings." & vbCrLf & "                         <br /><br />" & vbCrLf & "                    ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                        &nbsp;Only Administrators of this Password List are able to change these settings." & vbCrLf & "                         <br /><br />" & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 145936, 169, True})
         __BuildControl__control656 = ctrl
     End Function
@@ -38,11 +35,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlSecurityTabAdminAlert() As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim ctrl1 As System.Web.UI.HtmlControls.HtmlGenericControl
-        ctrl1 = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        ctrl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
 
-        Me.SecurityTabAdminAlert = ctrl1
-        ctrl = ctrl1
+        Me.SecurityTabAdminAlert = ctrl
         ctrl.ID = "SecurityTabAdminAlert"
         ctrl.Visible = false
         ctrl.Attributes("style") = "padding-left: 20px; float: left;"
@@ -63,10 +58,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control657() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(vbCrLf & "                </fieldset>" & vbCrLf & vbCrLf & "                 " & vbCrLf & "            </div>" & vbCrLf & "        ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                </fieldset>" & vbCrLf & vbCrLf & "                 " & vbCrLf & "            </div>" & vbCrLf & "        ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 146111, 80, True})
         __BuildControl__control657 = ctrl
     End Function
@@ -80,11 +72,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlSecurityPage() As Telerik.Web.UI.RadPageView
         Dim ctrl As Telerik.Web.UI.RadPageView
-        Dim ctrl1 As Telerik.Web.UI.RadPageView
-        ctrl1 = New Telerik.Web.UI.RadPageView
+        ctrl = New Telerik.Web.UI.RadPageView
 
-        Me.SecurityPage = ctrl1
-        ctrl = ctrl1
+        Me.SecurityPage = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "SecurityPage"
         ctrl.Attributes("style") = "position: absolute; background-color: White; z-index: 100;"
@@ -115,10 +105,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control658() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "        <!-- End of Security Tab -->  " & vbCrLf & vbCrLf & "       <!-- Beginning of Active Directory Actions Tab -->" & vbCrLf & "        ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "        <!-- End of Security Tab -->  " & vbCrLf & vbCrLf & "       <!-- Beginning of Active Directory Actions Tab -->" & vbCrLf & "        ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 146213, 113, True})
         __BuildControl__control658 = ctrl
     End Function
@@ -132,10 +119,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control659() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(vbCrLf & "            <div id=""ADActionsDIV"" style=""padding-left: 12px; padding-right: 7px; padding-top: 10px; width: 600px;"">" & vbCrLf & "                                " & vbCrLf & "                    You can perform any one of the following Active Directory Actions when you click on the 'Save' button. These actions will occur regardless of whether you change the password for this account or not.<br /><br />" & vbCrLf & vbCrLf & "                    ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(vbCrLf & "            <div id=""ADActionsDIV"" style=""padding-left: 12px; padding-right: 7px; padding-top: 10px; width: 600px;"">" & vbCrLf & "                                " & vbCrLf & "                    You can perform any one of the following Active Directory Actions when you click on the 'Save' button. These actions will occur regardless of whether you change the password for this account or not.<br /><br />" & vbCrLf & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 146447, 408, True})
         __BuildControl__control659 = ctrl
     End Function
@@ -149,11 +133,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlUnlockAccountCheckbox() As System.Web.UI.WebControls.CheckBox
         Dim ctrl As System.Web.UI.WebControls.CheckBox
-        Dim ctrl1 As System.Web.UI.WebControls.CheckBox
-        ctrl1 = New System.Web.UI.WebControls.CheckBox
+        ctrl = New System.Web.UI.WebControls.CheckBox
 
-        Me.UnlockAccountCheckbox = ctrl1
-        ctrl = ctrl1
+        Me.UnlockAccountCheckbox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "UnlockAccountCheckbox"
         ctrl.Checked = false
@@ -170,10 +152,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control660() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(" Unlock this account if locked<br />" & vbCrLf & "                    ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(" Unlock this account if locked<br />" & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 146929, 58, True})
         __BuildControl__control660 = ctrl
     End Function
@@ -187,11 +166,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlChangePasswordFirstLoginCheckbox() As System.Web.UI.WebControls.CheckBox
         Dim ctrl As System.Web.UI.WebControls.CheckBox
-        Dim ctrl1 As System.Web.UI.WebControls.CheckBox
-        ctrl1 = New System.Web.UI.WebControls.CheckBox
+        ctrl = New System.Web.UI.WebControls.CheckBox
 
-        Me.ChangePasswordFirstLoginCheckbox = ctrl1
-        ctrl = ctrl1
+        Me.ChangePasswordFirstLoginCheckbox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ChangePasswordFirstLoginCheckbox"
         ctrl.Checked = false
@@ -208,10 +185,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control661() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(" User must change password at next logon<br />" & vbCrLf & "                    ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(" User must change password at next logon<br />" & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 147072, 68, True})
         __BuildControl__control661 = ctrl
     End Function
@@ -225,11 +199,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlDisableAccountCheckbox() As System.Web.UI.WebControls.CheckBox
         Dim ctrl As System.Web.UI.WebControls.CheckBox
-        Dim ctrl1 As System.Web.UI.WebControls.CheckBox
-        ctrl1 = New System.Web.UI.WebControls.CheckBox
+        ctrl = New System.Web.UI.WebControls.CheckBox
 
-        Me.DisableAccountCheckbox = ctrl1
-        ctrl = ctrl1
+        Me.DisableAccountCheckbox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "DisableAccountCheckbox"
         ctrl.Checked = false
@@ -246,10 +218,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control662() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(" Disable this account<br />" & vbCrLf & "                    ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(" Disable this account<br />" & vbCrLf & "                    ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 147215, 49, True})
         __BuildControl__control662 = ctrl
     End Function
@@ -263,11 +232,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlEnableAccountCheckbox() As System.Web.UI.WebControls.CheckBox
         Dim ctrl As System.Web.UI.WebControls.CheckBox
-        Dim ctrl1 As System.Web.UI.WebControls.CheckBox
-        ctrl1 = New System.Web.UI.WebControls.CheckBox
+        ctrl = New System.Web.UI.WebControls.CheckBox
 
-        Me.EnableAccountCheckbox = ctrl1
-        ctrl = ctrl1
+        Me.EnableAccountCheckbox = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "EnableAccountCheckbox"
         ctrl.Checked = false
@@ -284,10 +251,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control663() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(" Enable this account<br />" & vbCrLf & "            </div>" & vbCrLf & "        ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(" Enable this account<br />" & vbCrLf & "            </div>" & vbCrLf & "        ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 147338, 56, True})
         __BuildControl__control663 = ctrl
     End Function
@@ -301,11 +265,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlADActionsTab() As Telerik.Web.UI.RadPageView
         Dim ctrl As Telerik.Web.UI.RadPageView
-        Dim ctrl1 As Telerik.Web.UI.RadPageView
-        ctrl1 = New Telerik.Web.UI.RadPageView
+        ctrl = New Telerik.Web.UI.RadPageView
 
-        Me.ADActionsTab = ctrl1
-        ctrl = ctrl1
+        Me.ADActionsTab = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "ADActionsTab"
         ctrl.Attributes("style") = "position: absolute; background-color: White; z-index: 100;"
@@ -332,10 +294,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control664() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "        <!-- End of Active Directory Actions Tab -->  " & vbCrLf & vbCrLf & "        <!-- Beginning of Reset Options Tab -->" & vbCrLf & "        ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "        <!-- End of Active Directory Actions Tab -->  " & vbCrLf & vbCrLf & "        <!-- Beginning of Reset Options Tab -->" & vbCrLf & "        ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 147416, 119, True})
         __BuildControl__control664 = ctrl
     End Function
@@ -349,10 +308,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control665() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(vbCrLf & "            <div id=""PasswordResetOptionsDiv"" style=""padding-left: 12px; padding-right: 7px; padding-top: 5px;"">" & vbCrLf & vbCrLf & "                <fieldset style=""width: 645px;"">" & vbCrLf & "                    <legend>Password Reset Script and Privileged Account Credentials</legend>" & vbCrLf & "                    <div style=""padding: 5px;"">" & vbCrLf & "                        Please select the appropriate Password Reset Script, and Privileged Account Credential, in order to perform the password reset." & vbCrLf & "                        <br /><br />" & vbCrLf & "                         <table>" & vbCrLf & "                            <tr>" & vbCrLf & "                                <td style=""height: 25px; width: 150px;"">")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(vbCrLf & "            <div id=""PasswordResetOptionsDiv"" style=""padding-left: 12px; padding-right: 7px; padding-top: 5px;"">" & vbCrLf & vbCrLf & "                <fieldset style=""width: 645px;"">" & vbCrLf & "                    <legend>Password Reset Script and Privileged Account Credentials</legend>" & vbCrLf & "                    <div style=""padding: 5px;"">" & vbCrLf & "                        Please select the appropriate Password Reset Script, and Privileged Account Credential, in order to perform the password reset." & vbCrLf & "                        <br /><br />" & vbCrLf & "                         <table>" & vbCrLf & "                            <tr>" & vbCrLf & "                                <td style=""height: 25px; width: 150px;"">")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 147667, 643, True})
         __BuildControl__control665 = ctrl
     End Function
@@ -366,11 +322,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlLabel4() As System.Web.UI.WebControls.Label
         Dim ctrl As System.Web.UI.WebControls.Label
-        Dim ctrl1 As System.Web.UI.WebControls.Label
-        ctrl1 = New System.Web.UI.WebControls.Label
+        ctrl = New System.Web.UI.WebControls.Label
 
-        Me.Label4 = ctrl1
-        ctrl = ctrl1
+        Me.Label4 = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "Label4"
         ctrl.Text = "Password Reset Script"
@@ -387,10 +341,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control666() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""height: 25px;"">" & vbCrLf & "                                    ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""height: 25px;"">" & vbCrLf & "                                    ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 148389, 137, True})
         __BuildControl__control666 = ctrl
     End Function
@@ -404,10 +355,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control668() As Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl1 As Telerik.Web.UI.RadComboBoxItem
-        ctrl1 = New Telerik.Web.UI.RadComboBoxItem
-
-        ctrl = ctrl1
+        ctrl = New Telerik.Web.UI.RadComboBoxItem
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.Text = "-- Select Password Reset Script --"
         ctrl.Font.Italic = true
@@ -441,11 +389,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlScripts() As Telerik.Web.UI.RadComboBox
         Dim ctrl As Telerik.Web.UI.RadComboBox
-        Dim ctrl1 As Telerik.Web.UI.RadComboBox
-        ctrl1 = New Telerik.Web.UI.RadComboBox
+        ctrl = New Telerik.Web.UI.RadComboBox
 
-        Me.Scripts = ctrl1
-        ctrl = ctrl1
+        Me.Scripts = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "Scripts"
         ctrl.Skin = "Metro"
@@ -473,10 +419,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control669() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                             <tr>" & vbCrLf & "                                <td style=""height: 25px; width: 150px;"">")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                             <tr>" & vbCrLf & "                                <td style=""height: 25px; width: 150px;"">")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 149091, 183, True})
         __BuildControl__control669 = ctrl
     End Function
@@ -490,11 +433,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlLabel15() As System.Web.UI.WebControls.Label
         Dim ctrl As System.Web.UI.WebControls.Label
-        Dim ctrl1 As System.Web.UI.WebControls.Label
-        ctrl1 = New System.Web.UI.WebControls.Label
+        ctrl = New System.Web.UI.WebControls.Label
 
-        Me.Label15 = ctrl1
-        ctrl = ctrl1
+        Me.Label15 = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "Label15"
         ctrl.Text = "Privileged Account"
@@ -511,10 +452,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control670() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""height: 25px;"">" & vbCrLf & "                                    ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""height: 25px;"">" & vbCrLf & "                                    ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 149351, 137, True})
         __BuildControl__control670 = ctrl
     End Function
@@ -528,11 +466,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlPrivilegedAccounts() As Telerik.Web.UI.RadComboBox
         Dim ctrl As Telerik.Web.UI.RadComboBox
-        Dim ctrl1 As Telerik.Web.UI.RadComboBox
-        ctrl1 = New Telerik.Web.UI.RadComboBox
+        ctrl = New Telerik.Web.UI.RadComboBox
 
-        Me.PrivilegedAccounts = ctrl1
-        ctrl = ctrl1
+        Me.PrivilegedAccounts = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PrivilegedAccounts"
         ctrl.Skin = "Metro"
@@ -553,10 +489,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control671() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                        </table>" & vbCrLf & "                        " & vbCrLf & "                        <br />" & vbCrLf & "                        <div class=""roundbox"">              " & vbCrLf & "                            <div class=""boxcontenttext"">" & vbCrLf & "                                <table style=""border: 0px; padding: 6px 10px 6px 10px;"">" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""vertical-align: top;"">")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                        </table>" & vbCrLf & "                        " & vbCrLf & "                        <br />" & vbCrLf & "                        <div class=""roundbox"">              " & vbCrLf & "                            <div class=""boxcontenttext"">" & vbCrLf & "                                <table style=""border: 0px; padding: 6px 10px 6px 10px;"">" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""vertical-align: top;"">")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 149683, 493, True})
         __BuildControl__control671 = ctrl
     End Function
@@ -570,11 +503,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlAlertImage() As System.Web.UI.WebControls.Image
         Dim ctrl As System.Web.UI.WebControls.Image
-        Dim ctrl1 As System.Web.UI.WebControls.Image
-        ctrl1 = New System.Web.UI.WebControls.Image
+        ctrl = New System.Web.UI.WebControls.Image
 
-        Me.AlertImage = ctrl1
-        ctrl = ctrl1
+        Me.AlertImage = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "AlertImage"
         ctrl.ImageUrl = "~/images/red-info-16.png"
@@ -592,10 +523,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control672() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                        <td style=""vertical-align: top;width: 5px;"">&nbsp;-&nbsp;</td>" & vbCrLf & "                                        <td style=""vertical-align: top; color: #000000;"">Not all Reset Scripts require a Privileged Account. See KB Article in menu Help -> User Manual.</td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""vertical-align: top;""></td>" & vbCrLf & "                                        <td style=""vertical-align: top;width: 5px;"">&nbsp;-&nbsp;</td>" & vbCrLf & "                                        <td style=""vertical-align: top; color: #000000;"">Active Directory Accounts do not require you to select a Reset Script.</td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </table>" & vbCrLf & "                            </div>" & vbCrLf & "                        </div>                        " & vbCrLf & "                    </div>" & vbCrLf & "                </fieldset>" & vbCrLf & "                               " & vbCrLf & "                <fieldset style=""width: 645px; margin-top: 10px;"">" & vbCrLf & "                    <legend>Password Reset Schedule</legend>" & vbCrLf & "                    <div style=""padding: 5px;"">" & vbCrLf & "                        ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                        <td style=""vertical-align: top;width: 5px;"">&nbsp;-&nbsp;</td>" & vbCrLf & "                                        <td style=""vertical-align: top; color: #000000;"">Not all Reset Scripts require a Privileged Account. See KB Article in menu Help -> User Manual.</td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""vertical-align: top;""></td>" & vbCrLf & "                                        <td style=""vertical-align: top;width: 5px;"">&nbsp;-&nbsp;</td>" & vbCrLf & "                                        <td style=""vertical-align: top; color: #000000;"">Active Directory Accounts do not require you to select a Reset Script.</td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </table>" & vbCrLf & "                            </div>" & vbCrLf & "                        </div>                        " & vbCrLf & "                    </div>" & vbCrLf & "                </fieldset>" & vbCrLf & "                               " & vbCrLf & "                <fieldset style=""width: 645px; margin-top: 10px;"">" & vbCrLf & "                    <legend>Password Reset Schedule</legend>" & vbCrLf & "                    <div style=""padding: 5px;"">" & vbCrLf & "                        ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 150279, 1207, True})
         __BuildControl__control672 = ctrl
     End Function
@@ -609,10 +537,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control673() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 151542, 30, True})
         __BuildControl__control673 = ctrl
     End Function
@@ -626,11 +551,9 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControlEnablePasswordResetSchedule() As System.Web.UI.WebControls.CheckBox
         Dim ctrl As System.Web.UI.WebControls.CheckBox
-        Dim ctrl1 As System.Web.UI.WebControls.CheckBox
-        ctrl1 = New System.Web.UI.WebControls.CheckBox
+        ctrl = New System.Web.UI.WebControls.CheckBox
 
-        Me.EnablePasswordResetSchedule = ctrl1
-        ctrl = ctrl1
+        Me.EnablePasswordResetSchedule = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "EnablePasswordResetSchedule"
         ctrl.AutoPostBack = false
@@ -648,10 +571,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control674() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
-        Dim ctrl1 As System.Web.UI.LiteralControl
-        ctrl1 = New System.Web.UI.LiteralControl("&nbsp;When this Password expires, Auto-Generate a new one and perform any reset tasks at the time of:" & vbCrLf & "                        <div>" & vbCrLf & "                            <div style=""padding-left: 27px; padding-top: 3px;"">" & vbCrLf & "                                ")
-
-        ctrl = ctrl1
+        ctrl = New System.Web.UI.LiteralControl("&nbsp;When this Password expires, Auto-Generate a new one and perform any reset tasks at the time of:" & vbCrLf & "                        <div>" & vbCrLf & "                            <div style=""padding-left: 27px; padding-top: 3px;"">" & vbCrLf & "                                ")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 151678, 247, True})
         __BuildControl__control674 = ctrl
     End Function
@@ -665,10 +585,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control676() As Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl1 As Telerik.Web.UI.RadComboBoxItem
-        ctrl1 = New Telerik.Web.UI.RadComboBoxItem
-
-        ctrl = ctrl1
+        ctrl = New Telerik.Web.UI.RadComboBoxItem
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.Text = "00"
         ctrl.Value = "00"
@@ -685,10 +602,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control677() As Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl1 As Telerik.Web.UI.RadComboBoxItem
-        ctrl1 = New Telerik.Web.UI.RadComboBoxItem
-
-        ctrl = ctrl1
+        ctrl = New Telerik.Web.UI.RadComboBoxItem
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.Text = "01"
         ctrl.Value = "01"
@@ -705,10 +619,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control678() As Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl1 As Telerik.Web.UI.RadComboBoxItem
-        ctrl1 = New Telerik.Web.UI.RadComboBoxItem
-
-        ctrl = ctrl1
+        ctrl = New Telerik.Web.UI.RadComboBoxItem
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.Text = "02"
         ctrl.Value = "02"
