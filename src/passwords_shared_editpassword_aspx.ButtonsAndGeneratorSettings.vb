@@ -6,7 +6,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlImage4() As Global.System.Web.UI.WebControls.Image
         Dim ctrl As New Global.System.Web.UI.WebControls.Image()
         Me.Image4 = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "Image4"
         ctrl.ImageUrl = "~/images/red-info-16.png"
         ctrl.ImageAlign = Global.System.Web.UI.WebControls.ImageAlign.AbsBottom
@@ -52,7 +52,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlSaveProgressImage() As Global.System.Web.UI.WebControls.Image
         Dim ctrl As New Global.System.Web.UI.WebControls.Image()
         Me.SaveProgressImage = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "SaveProgressImage"
         ctrl.ImageUrl = "~/images/spacer.gif"
         ctrl.ImageAlign = Global.System.Web.UI.WebControls.ImageAlign.AbsMiddle
@@ -78,7 +78,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlSaveButton() As Global.System.Web.UI.WebControls.LinkButton
         Dim ctrl As New Global.System.Web.UI.WebControls.LinkButton()
         Me.SaveButton = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "SaveButton"
         ctrl.CssClass = "stLink2"
         ctrl.CausesValidation = False
@@ -108,7 +108,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlCancelButton() As Global.System.Web.UI.WebControls.LinkButton
         Dim ctrl As New Global.System.Web.UI.WebControls.LinkButton()
         Me.CancelButton = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "CancelButton"
         ctrl.CssClass = "stLink2"
         ctrl.CausesValidation = False
@@ -131,7 +131,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlPG_IncludeAlphaSpecial() As Global.System.Web.UI.WebControls.CheckBox
         Dim ctrl As New Global.System.Web.UI.WebControls.CheckBox()
         Me.PG_IncludeAlphaSpecial = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PG_IncludeAlphaSpecial"
         ctrl.Text = ""
         ctrl.Visible = False
@@ -150,7 +150,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlPG_IncludeWordPhrases() As Global.System.Web.UI.WebControls.CheckBox
         Dim ctrl As New Global.System.Web.UI.WebControls.CheckBox()
         Me.PG_IncludeWordPhrases = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PG_IncludeWordPhrases"
         ctrl.Text = ""
         ctrl.Visible = False
@@ -169,7 +169,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlMinLength() As Global.System.Web.UI.WebControls.TextBox
         Dim ctrl As New Global.System.Web.UI.WebControls.TextBox()
         Me.MinLength = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "MinLength"
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(50.0, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.Visible = False
@@ -188,7 +188,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlMaxLength() As Global.System.Web.UI.WebControls.TextBox
         Dim ctrl As New Global.System.Web.UI.WebControls.TextBox()
         Me.MaxLength = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "MaxLength"
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(50.0, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.Visible = False
@@ -207,7 +207,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlLowerCaseChars() As Global.System.Web.UI.WebControls.CheckBox
         Dim ctrl As New Global.System.Web.UI.WebControls.CheckBox()
         Me.LowerCaseChars = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "LowerCaseChars"
         ctrl.Text = "Lower-case"
         ctrl.Visible = False
@@ -226,7 +226,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlUpperCaseChars() As Global.System.Web.UI.WebControls.CheckBox
         Dim ctrl As New Global.System.Web.UI.WebControls.CheckBox()
         Me.UpperCaseChars = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "UpperCaseChars"
         ctrl.Text = "Upper-case"
         ctrl.Visible = False
@@ -245,7 +245,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlNumberChars() As Global.System.Web.UI.WebControls.CheckBox
         Dim ctrl As New Global.System.Web.UI.WebControls.CheckBox()
         Me.NumberChars = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "NumberChars"
         ctrl.Text = "Numbers"
         ctrl.Visible = False
@@ -264,7 +264,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlIncludeHigherAlphaRatio() As Global.System.Web.UI.WebControls.CheckBox
         Dim ctrl As New Global.System.Web.UI.WebControls.CheckBox()
         Me.IncludeHigherAlphaRatio = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "IncludeHigherAlphaRatio"
         ctrl.Visible = False
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 176008, 76, False})
@@ -282,7 +282,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlIncludeAmbiguousChars() As Global.System.Web.UI.WebControls.CheckBox
         Dim ctrl As New Global.System.Web.UI.WebControls.CheckBox()
         Me.IncludeAmbiguousChars = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "IncludeAmbiguousChars"
         ctrl.Visible = False
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 176090, 74, False})
@@ -300,7 +300,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlIncludeSpecialChars() As Global.System.Web.UI.WebControls.CheckBox
         Dim ctrl As New Global.System.Web.UI.WebControls.CheckBox()
         Me.IncludeSpecialChars = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "IncludeSpecialChars"
         ctrl.Visible = False
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 176170, 72, False})
@@ -318,7 +318,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlSpecialChars() As Global.System.Web.UI.WebControls.TextBox
         Dim ctrl As New Global.System.Web.UI.WebControls.TextBox()
         Me.SpecialChars = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "SpecialChars"
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(250.0, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.Visible = False
@@ -337,7 +337,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlIncludeBrackets() As Global.System.Web.UI.WebControls.CheckBox
         Dim ctrl As New Global.System.Web.UI.WebControls.CheckBox()
         Me.IncludeBrackets = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "IncludeBrackets"
         ctrl.Visible = False
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 176342, 68, False})
@@ -355,7 +355,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlBracketChars() As Global.System.Web.UI.WebControls.TextBox
         Dim ctrl As New Global.System.Web.UI.WebControls.TextBox()
         Me.BracketChars = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "BracketChars"
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(250.0, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.Visible = False
@@ -374,7 +374,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlPG_NumberOfWords() As Global.System.Web.UI.WebControls.TextBox
         Dim ctrl As New Global.System.Web.UI.WebControls.TextBox()
         Me.PG_NumberOfWords = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PG_NumberOfWords"
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(250.0, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.Visible = False
@@ -393,7 +393,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlPG_MaximumWordLength() As Global.System.Web.UI.WebControls.TextBox
         Dim ctrl As New Global.System.Web.UI.WebControls.TextBox()
         Me.PG_MaximumWordLength = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PG_MaximumWordLength"
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(250.0, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.Visible = False
@@ -412,7 +412,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlPG_PrefixAppendWords() As Global.System.Web.UI.WebControls.TextBox
         Dim ctrl As New Global.System.Web.UI.WebControls.TextBox()
         Me.PG_PrefixAppendWords = ctrl
-        ctrl.ApplyStyleSheetSkin(CType(Me, Global.System.Web.UI.Page))
+        ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "PG_PrefixAppendWords"
         ctrl.Width = New Global.System.Web.UI.WebControls.Unit(250.0, Global.System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.Visible = False

@@ -198,9 +198,9 @@ Partial Public Class passwords_shared_editpassword_aspx
         ' 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "GenericField1Select"
-        CType(__ctrl, Global.Telerik.Web.UI.RadDataBoundControl).Skin = "Metro"
-        CType(__ctrl, Global.Telerik.Web.UI.ControlItemContainer).CausesValidation = False
-        CType(__ctrl, Global.Telerik.Web.UI.RadDataBoundControl).Width = New Global.System.Web.UI.WebControls.Unit(414, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.Skin = "Metro"
+        __ctrl.CausesValidation = False
+        __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(414, Global.System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.MaxHeight = New Global.System.Web.UI.WebControls.Unit(220, Global.System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.Filter = Global.Telerik.Web.UI.RadComboBoxFilter.Contains
         __ctrl.AllowCustomText = False

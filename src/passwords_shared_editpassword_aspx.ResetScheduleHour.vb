@@ -8,9 +8,6 @@ Imports System.Web.UI.HtmlControls
 Imports Telerik.Web.UI
 Imports VB = Microsoft.VisualBasic
 
-'**************************************************************
-'************** Partial Class Declaration *********************
-'**************************************************************
 Namespace ASP
 Partial Public Class passwords_shared_editpassword_aspx
     Inherits Global.passwords_Shared_editpassword
