@@ -1,9 +1,6 @@
 Option Strict On
 Option Explicit On
 
-Imports System.Web.UI.WebControls
-Imports Telerik.Web.UI
-
 Partial Public Class passwords_Shared_editpassword
 
     '''<summary>

@@ -1,6 +1,3 @@
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
-
 Namespace ASP
 Partial Public Class passwords_shared_editpassword_aspx
     Inherits passwords_Shared_editpassword

@@ -1,8 +1,6 @@
 Option Strict On
 Option Explicit On
 
-Imports System.Web
-Imports System.Web.Caching
 Imports System.Web.UI
 Imports System.Web.UI.HtmlControls
 Imports System.Web.UI.WebControls

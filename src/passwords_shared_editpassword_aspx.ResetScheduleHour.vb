@@ -1,13 +1,3 @@
-Imports System
-Imports System.Data.SqlClient
-Imports System.Web
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
-Imports System.Web.UI.WebControls.WebControl
-Imports System.Web.UI.HtmlControls
-Imports Telerik.Web.UI
-Imports VB = Microsoft.VisualBasic
-
 Namespace ASP
 Partial Public Class passwords_shared_editpassword_aspx
     Inherits Global.passwords_Shared_editpassword

@@ -1,13 +1,6 @@
 Option Strict On
 Option Explicit On
 
-Imports System.Web
-Imports System.Web.Security
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
-Imports System.Web.UI.WebControls.WebControl
-Imports System.Web.UI.HtmlControls
-
 Namespace ASP
 Partial Public Class passwords_shared_editpassword_aspx
     Inherits Global.passwords_Shared_editpassword

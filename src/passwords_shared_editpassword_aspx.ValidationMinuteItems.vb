@@ -1,5 +1,3 @@
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
 Imports Telerik.Web.UI
 
 Namespace ASP

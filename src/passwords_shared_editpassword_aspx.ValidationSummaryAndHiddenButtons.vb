@@ -1,21 +1,7 @@
-#Region "Imports"
-
-Imports System
-Imports System.DirectoryServices
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
-
-Imports Telerik.Web.UI
-
-Imports System.Web.UI.HtmlControls
-
-#End Region
-
 Namespace ASP
 Partial Class passwords_shared_editpassword_aspx
     Inherits passwords_Shared_editpassword
 
-#Region "Code Before Page Load"
     ''' <summary>
     ''' Builds the summary for this page's validators. The debugger steps over these builder
     ''' methods, so breakpoints inside them are skipped.
@@ -256,9 +242,5 @@ Partial Class passwords_shared_editpassword_aspx
         Return control
 
     End Function
-
-
-#End Region
-
 End Class
 End Namespace
