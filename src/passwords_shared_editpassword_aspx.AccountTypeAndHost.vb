@@ -15,7 +15,7 @@ Namespace ASP
             ctrl.ID = "PasswordResetDiv"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "height: 30px;")
             Dim openingLiteral As LiteralControl = Me.__BuildControl__control221()
-            Dim titleLabel As Label
+            Dim managedAccountLabel As Label
             Dim literalAfterLabel As LiteralControl
             Dim resetCheckBox As CheckBox
             Dim literalAfterReset As LiteralControl
@@ -25,8 +25,8 @@ Namespace ASP
             Dim closingLiteral As LiteralControl
             Dim parser As IParserAccessor = ctrl
             parser.AddParsedSubObject(openingLiteral)
-            titleLabel = Me.__BuildControlLabel5()
-            parser.AddParsedSubObject(titleLabel)
+            managedAccountLabel = Me.__BuildControlLabel5()
+            parser.AddParsedSubObject(managedAccountLabel)
             literalAfterLabel = Me.__BuildControl__control222()
             parser.AddParsedSubObject(literalAfterLabel)
             resetCheckBox = Me.__BuildControlPasswordResetEnabled()
@@ -151,7 +151,7 @@ Namespace ASP
             ctrl.ID = "AccountTypeDiv"
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "height: 30px;")
             Dim openingLiteral As LiteralControl = Me.__BuildControl__control227()
-            Dim titleLabel As Label
+            Dim accountTypeLabel As Label
             Dim requiredMarker As HtmlGenericControl
             Dim literalAfterLabel As LiteralControl
             Dim nodeImg As Image
@@ -160,8 +160,8 @@ Namespace ASP
             Dim closingLiteral As LiteralControl
             Dim parser As IParserAccessor = ctrl
             parser.AddParsedSubObject(openingLiteral)
-            titleLabel = Me.__BuildControlLabel14()
-            parser.AddParsedSubObject(titleLabel)
+            accountTypeLabel = Me.__BuildControlLabel14()
+            parser.AddParsedSubObject(accountTypeLabel)
             requiredMarker = Me.__BuildControlAccountType_Required()
             parser.AddParsedSubObject(requiredMarker)
             literalAfterLabel = Me.__BuildControl__control229()

@@ -101,23 +101,19 @@ Partial Public Class passwords_shared_editpassword_aspx
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control370)
 
-        Dim GenericField5Password1 As Global.System.Web.UI.WebControls.TextBox = Me.__BuildControlGenericField5Password
-        __parser1.AddParsedSubObject(GenericField5Password1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5Password)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control371)
 
-        Dim CopyClipboard71 As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlCopyClipboard7
-        __parser1.AddParsedSubObject(CopyClipboard71)
+        __parser1.AddParsedSubObject(Me.__BuildControlCopyClipboard7)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control372)
 
-        Dim GenericField5VisibilityButton1 As Global.System.Web.UI.WebControls.ImageButton = Me.__BuildControlGenericField5VisibilityButton
-        __parser1.AddParsedSubObject(GenericField5VisibilityButton1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5VisibilityButton)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control373)
 
-        Dim GenericField5GeneratePasswordButton1 As Global.System.Web.UI.WebControls.ImageButton = Me.__BuildControlGenericField5GeneratePasswordButton
-        __parser1.AddParsedSubObject(GenericField5GeneratePasswordButton1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5GeneratePasswordButton)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control374)
 
@@ -207,8 +203,7 @@ Partial Public Class passwords_shared_editpassword_aspx
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control376)
 
-        Dim GenericField5Select1 As Global.Telerik.Web.UI.RadComboBox = Me.__BuildControlGenericField5Select
-        __parser1.AddParsedSubObject(GenericField5Select1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5Select)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control377)
 
@@ -291,8 +286,7 @@ Partial Public Class passwords_shared_editpassword_aspx
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control379)
 
-        Dim GenericField5Radio1 As Global.System.Web.UI.WebControls.RadioButtonList = Me.__BuildControlGenericField5Radio
-        __parser1.AddParsedSubObject(GenericField5Radio1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5Radio)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control380)
 
@@ -385,8 +379,7 @@ Partial Public Class passwords_shared_editpassword_aspx
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control382)
 
-        Dim GenericField5Date1 As Global.Telerik.Web.UI.RadDatePicker = Me.__BuildControlGenericField5Date
-        __parser1.AddParsedSubObject(GenericField5Date1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5Date)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control384)
 
@@ -424,41 +417,33 @@ Partial Public Class passwords_shared_editpassword_aspx
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control361)
 
-        Dim GenericField5Label1 As Global.System.Web.UI.WebControls.Label = Me.__BuildControlGenericField5Label
-        __parser1.AddParsedSubObject(GenericField5Label1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5Label)
 
-        Dim GenericField5_Required1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlGenericField5_Required
-        __parser1.AddParsedSubObject(GenericField5_Required1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5_Required)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control363)
 
-        Dim GenericField5TextDiv1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlGenericField5TextDiv
-        __parser1.AddParsedSubObject(GenericField5TextDiv1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5TextDiv)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control366)
 
-        Dim GenericField5FreeTextDiv1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlGenericField5FreeTextDiv
-        __parser1.AddParsedSubObject(GenericField5FreeTextDiv1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5FreeTextDiv)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control369)
 
-        Dim GenericField5PasswordDiv1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlGenericField5PasswordDiv
-        __parser1.AddParsedSubObject(GenericField5PasswordDiv1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5PasswordDiv)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control375)
 
-        Dim GenericField5SelectDiv1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlGenericField5SelectDiv
-        __parser1.AddParsedSubObject(GenericField5SelectDiv1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5SelectDiv)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control378)
 
-        Dim GenericField5RadioDiv1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlGenericField5RadioDiv
-        __parser1.AddParsedSubObject(GenericField5RadioDiv1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5RadioDiv)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control381)
 
-        Dim GenericField5DateDiv1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControlGenericField5DateDiv
-        __parser1.AddParsedSubObject(GenericField5DateDiv1)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField5DateDiv)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control385)
 
@@ -617,8 +602,7 @@ Partial Public Class passwords_shared_editpassword_aspx
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control390)
 
-        Dim GenericField61 As Global.System.Web.UI.WebControls.TextBox = Me.__BuildControlGenericField6
-        __parser1.AddParsedSubObject(GenericField61)
+        __parser1.AddParsedSubObject(Me.__BuildControlGenericField6)
 
         __parser1.AddParsedSubObject(Me.__BuildControl__control391)
 
