@@ -115,8 +115,8 @@ Namespace ASP
         Private Function __BuildControl__control292() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          ' Opens an outer table, a row and a 290px cell around the password box. Only
-          ' __BuildControl__control296 closes all of these. The adds in
+          ' Opens an outer table, a row and a 290px cell around the password box.
+          ' __BuildControl__control293 closes the cell, __BuildControl__control296 the rest. The adds in
           ' __BuildControlGenericField2PasswordDiv must keep this order, or the emitted tags will
           ' not nest.
           __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 290px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
@@ -272,9 +272,9 @@ Namespace ASP
         Private Function __BuildControl__control296() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          ' Closes, in reverse order, every tag opened by __BuildControl__control292 and
-          ' __BuildControl__control293: the inner cell, row and table, then the outer cell, row
-          ' and table.
+          ' Closes, in reverse order, the generate cell opened by __BuildControl__control295, the
+          ' inner row and table and the outer cell opened by __BuildControl__control293, then the
+          ' outer row and table opened by __BuildControl__control292.
           __ctrl = New System.Web.UI.LiteralControl("&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 80801, 282, True)

@@ -52,8 +52,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As New HtmlGenericControl("span")
         GenericField3_Required = ctrl
         ctrl.ID = "GenericField3_Required"
-        ' The class is written as a raw attribute because HtmlGenericControl renders attributes
-        ' verbatim.
+        ' The class is written as a raw attribute because HtmlGenericControl has no CssClass
+        ' property.
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "requiredField")
         Dim child As LiteralControl = __BuildControl__control310()
         Dim parser As IParserAccessor = ctrl
@@ -189,8 +189,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         ' the box.
         ctrl.CssClass = "floatLeft"
         ctrl.AutoCompleteType = AutoCompleteType.Disabled
-        ' The raw autocomplete attribute is written in addition to AutoCompleteType. Removing
-        ' either one changes the markup the browser receives for this masked box.
+        ' The raw autocomplete attribute is the one the browser receives: a masked box writes none
+        ' for AutoCompleteType.
         CType(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 84347, 171, False})
         Return ctrl

@@ -255,13 +255,13 @@ Partial Public Class passwords_shared_editpassword_aspx
         __ctrl.Attributes.Add("style", "padding-bottom: 5px;")
         Dim __parser1 As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
         ' Child order is render order: label, required marker, then one wrapper div per input kind
-        ' (text, free text, password, select, radio, date), with whitespace literals between them.
+        ' (text, free text, password, select, radio, date), with literal markup between them.
         __parser1.AddParsedSubObject(Me.__BuildControl__control335)
         __parser1.AddParsedSubObject(Me.__BuildControlGenericField4Label)
         __parser1.AddParsedSubObject(Me.__BuildControlGenericField4_Required)
         __parser1.AddParsedSubObject(Me.__BuildControl__control337)
         ' Each input kind sits in its own div with an ID, so page code can show or hide that whole
-        ' kind, including its surrounding whitespace, through that one div.
+        ' kind through that one div.
         __parser1.AddParsedSubObject(Me.__BuildControlGenericField4TextDiv)
         __parser1.AddParsedSubObject(Me.__BuildControl__control340)
         __parser1.AddParsedSubObject(Me.__BuildControlGenericField4FreeTextDiv)
@@ -560,8 +560,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.CopyClipboard7 = __ctrl
-        ' Attributes on an HtmlGenericControl are rendered as given, and the order in which they
-        ' are added here is the order they appear in the tag.
+        ' Attributes on an HtmlGenericControl render after its id, in the order they are added
+        ' here.
         __ctrl.Attributes.Add("class", "multiple")
         __ctrl.ID = "CopyClipboard7"
         __ctrl.Attributes.Add("passwordvalue", "")

@@ -275,8 +275,7 @@ Namespace ASP
         Private Function __BuildControl__control27() As AjaxSetting
             Dim __ctrl As AjaxSetting = New AjaxSetting()
             ' Every password field follows the same pattern: a visibility setting and a generate
-            ' setting, and each updates the triggering button plus that field's password box. Keep
-            ' new fields consistent with fields 1 to 5.
+            ' setting, and each updates the triggering button plus that field's password box.
             __ctrl.AjaxControlID = "GenericField1VisibilityButton"
             Me.__BuildControl__control28(__ctrl.UpdatedControls)
             Return __ctrl

@@ -163,8 +163,8 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("class", "copyotp")
             CType(ctrl, IAttributeAccessor).SetAttribute("title", "Copy to clipboard")
             CType(ctrl, IAttributeAccessor).SetAttribute("clipvalue", "")
-            ' This background path is root-relative rather than ~/. Unlike the ImageUrl values on
-            ' this page, it is not adjusted when the site runs under a virtual directory.
+            ' This background path is root-relative rather than ~/. Unlike ImageUrl values given with
+            ' ~/, it is not adjusted when the site runs under a virtual directory.
             CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-left: 5px; margin-top: 3px; float: left; width:13px; height:13px; cursor: pointer;background-image: url(/images/clipboard.png);")
             Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 134860, 224, False})
             Return ctrl

@@ -7,7 +7,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     Inherits Global.passwords_Shared_editpassword
 
     ''' <summary>
-    ''' Each builder below makes one piece of the edit form and attaches it to this page's matching
+    ''' Each builder below makes one piece of the edit form; one for a named control also sets its
     ''' field. The LiteralControl pieces are raw HTML fragments that open or close tags, so they
     ''' only form valid markup when added in the order the container builders use.
     ''' </summary>
@@ -24,10 +24,8 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControlUserNameLabel() As Label
         Dim ctrl As Label = New Label()
-        ' The field is assigned before any other setup, so page code that reads UserNameLabel gets
-        ' this same instance.
         UserNameLabel = ctrl
-        ' The skin is applied first, so the ID and Text set below replace any values the skin
+        ' The skin is applied first, so the Text set below replaces any value the skin
         ' supplies.
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "UserNameLabel"
@@ -115,7 +113,7 @@ Partial Public Class passwords_shared_editpassword_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control250() As LiteralControl
-        ' This closes the cell, row and table opened by the first fragment in this group.
+        ' This closes the last cell, and the row and table opened by the first fragment in this group.
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & vbTab & "                </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "            ")
         Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 71967, 91, True})
         Return literal
@@ -359,10 +357,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         GenericField1FreeText = ctrl
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "GenericField1FreeText"
-        ' This box is 408px wide, while the other variants are 410px.
+        ' This box is 408px wide, while the text and password variants are 410px.
         ctrl.Width = New Unit(408.0R, UnitType.Pixel)
-        ' The fixed 75px height sets the box size. With 5 rows, that is 75 / 5 = 15px for each
-        ' line.
         ctrl.Height = New Unit(75.0R, UnitType.Pixel)
         ' In multi-line mode this renders as a textarea, where MaxLength would not apply, and none
         ' is set here.

@@ -17,7 +17,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         ' anything the page's style-sheet skin sets for the same properties. In the reverse order
         ' the skin would win.
         __ctrl.ApplyStyleSheetSkin(Me)
-        ' Text and Value hold the same unpadded string, so the number shown is the number posted
+        ' Text and Value hold the same two-digit string, so the number shown is the number posted
         ' back. For example, "25" reads back as "25" and parses straight to 25.
         __ctrl.Text = "25"
         __ctrl.Value = "25"

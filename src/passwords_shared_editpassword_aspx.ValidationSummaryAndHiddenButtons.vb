@@ -3,8 +3,7 @@ Partial Class passwords_shared_editpassword_aspx
     Inherits passwords_Shared_editpassword
 
     ''' <summary>
-    ''' Builds the summary for this page's validators. The debugger steps over these builder
-    ''' methods, so breakpoints inside them are skipped.
+    ''' Builds the summary for this page's validators.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlValidationSummary1() As System.Web.UI.WebControls.ValidationSummary
