@@ -24,7 +24,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
+        ctrl.Text = vbCrLf & "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 119751, 30, True})
         Return ctrl
@@ -54,10 +54,9 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & _
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <!-- Password Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & _
+            vbCrLf & _
+            "                            <!-- Password Field -->" & vbCrLf & _
             "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 119787, 85, True})
@@ -69,11 +68,10 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & _
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                        <td style=""width: 290px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & _
+            "                                <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & vbCrLf & _
+            "                                    <tr>" & vbCrLf & _
+            "                                        <td style=""width: 290px;"">" & vbCrLf & _
             "                                            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 119923, 240, True})
@@ -103,13 +101,12 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & _
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                        <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                            <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & _
+            "                                        </td>" & vbCrLf & _
+            "                                        <td>" & vbCrLf & _
+            "                                            <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & vbCrLf & _
+            "                                                <tr>" & vbCrLf & _
+            "                                                    <td valign=""top"">" & vbCrLf & _
             "                                                        "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 120335, 372, True})
@@ -139,10 +136,9 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & _
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & _
+            "                                                    </td>" & vbCrLf & _
+            "                                                    <td valign=""top"">" & vbCrLf & _
             "                                                        "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 120953, 188, True})
@@ -172,8 +168,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = "&nbsp;</td>" & vbCrLf & _
+            "                                                    <td valign=""top"">" & vbCrLf & _
             "                                                        "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 121371, 140, True})
@@ -203,12 +199,12 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                            </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = "&nbsp;</td>" & vbCrLf & _
+            "                                                </tr>" & vbCrLf & _
+            "                                            </table>" & vbCrLf & _
+            "                                        </td>" & vbCrLf & _
+            "                                    </tr>" & vbCrLf & _
+            "                                </table>" & vbCrLf & _
             "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 121737, 282, True})
@@ -245,7 +241,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Select List Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
+        ctrl.Text = vbCrLf & vbCrLf & "                            <!-- Select List Field -->" & vbCrLf & "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 122025, 88, True})
         Return ctrl
@@ -256,7 +252,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "
+        ctrl.Text = vbCrLf & "                                "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 122162, 34, True})
         Return ctrl
@@ -289,7 +285,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
+        ctrl.Text = vbCrLf & "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 122633, 30, True})
         Return ctrl
@@ -319,7 +315,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Radio Buttons Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
+        ctrl.Text = vbCrLf & vbCrLf & "                            <!-- Radio Buttons Field -->" & vbCrLf & "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 122669, 90, True})
         Return ctrl
@@ -330,7 +326,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "
+        ctrl.Text = vbCrLf & "                                "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 122807, 34, True})
         Return ctrl
@@ -357,7 +353,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
+        ctrl.Text = vbCrLf & "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 123019, 30, True})
         Return ctrl
@@ -387,7 +383,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Date Picker Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
+        ctrl.Text = vbCrLf & vbCrLf & "                            <!-- Date Picker Field -->" & vbCrLf & "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 123055, 88, True})
         Return ctrl
@@ -398,7 +394,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "
+        ctrl.Text = vbCrLf & "                                "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 123212, 34, True})
         Return ctrl
@@ -433,7 +429,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "
+        ctrl.Text = vbCrLf & "                            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 123534, 30, True})
         Return ctrl
@@ -464,7 +460,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            "
+        ctrl.Text = vbCrLf & "                        </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 123570, 98, True})
         Return ctrl
@@ -508,7 +504,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "       " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            "
+        ctrl.Text = "       " & vbCrLf & vbCrLf & "            "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 123674, 23, True})
         Return ctrl
@@ -519,7 +515,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                <div style=""float: left; width: 140px;"">"
+        ctrl.Text = vbCrLf & "                <div style=""float: left; width: 140px;"">"
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 123751, 58, True})
         Return ctrl

@@ -12,7 +12,7 @@ Namespace ASP
           Dim __ctrl As System.Web.UI.LiteralControl
           ' Literal text is written to the response exactly as given. The HTML comment inside it
           ' reaches the browser, and nothing in it is encoded.
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Free Text Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Free Text Field -->" & vbCrLf & "                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 78524, 86, True)
           Return __ctrl
@@ -23,7 +23,7 @@ Namespace ASP
         Private Function __BuildControl__control289() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 78660, 34, True)
           Return __ctrl
@@ -61,7 +61,7 @@ Namespace ASP
         Private Function __BuildControl__control290() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 78821, 30, True)
           Return __ctrl
@@ -104,7 +104,7 @@ Namespace ASP
         Private Function __BuildControl__control291() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Password Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Password Field -->" & vbCrLf & "                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 78857, 85, True)
           Return __ctrl
@@ -119,7 +119,7 @@ Namespace ASP
           ' __BuildControl__control293 closes the cell, __BuildControl__control296 the rest. The adds in
           ' __BuildControlGenericField2PasswordDiv must keep this order, or the emitted tags will
           ' not nest.
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 290px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""width: 290px;"">" & vbCrLf & "                                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 78992, 240, True)
           Return __ctrl
@@ -160,7 +160,7 @@ Namespace ASP
           Dim __ctrl As System.Web.UI.LiteralControl
           ' Closes the password cell and opens a second cell. That cell holds a nested table with
           ' one top-aligned cell each for the copy, visibility and generate controls.
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        <td>" & vbCrLf & "                                            <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & vbCrLf & "                                                <tr>" & vbCrLf & "                                                    <td valign=""top"">" & vbCrLf & "                                                        ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 79403, 372, True)
           Return __ctrl
@@ -198,7 +198,7 @@ Namespace ASP
 
           Dim __ctrl As System.Web.UI.LiteralControl
           ' Closes the copy cell and opens the cell for the visibility button.
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                                    </td>" & vbCrLf & "                                                    <td valign=""top"">" & vbCrLf & "                                                        ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 80019, 188, True)
           Return __ctrl
@@ -237,7 +237,7 @@ Namespace ASP
           Dim __ctrl As System.Web.UI.LiteralControl
           ' The non-breaking space keeps a gap after the visibility button before its cell closes.
           ' The text then opens the cell for the generate button.
-          __ctrl = New System.Web.UI.LiteralControl("&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    <td valign=""top"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                        ")
+          __ctrl = New System.Web.UI.LiteralControl("&nbsp;</td>" & vbCrLf & "                                                    <td valign=""top"">" & vbCrLf & "                                                        ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 80436, 140, True)
           Return __ctrl
@@ -275,7 +275,7 @@ Namespace ASP
           ' Closes, in reverse order, the generate cell opened by __BuildControl__control295, the
           ' inner row and table and the outer cell opened by __BuildControl__control293, then the
           ' outer row and table opened by __BuildControl__control292.
-          __ctrl = New System.Web.UI.LiteralControl("&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+          __ctrl = New System.Web.UI.LiteralControl("&nbsp;</td>" & vbCrLf & "                                                </tr>" & vbCrLf & "                                            </table>" & vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </table>" & vbCrLf & "                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 80801, 282, True)
           Return __ctrl
@@ -340,7 +340,7 @@ Namespace ASP
         Private Function __BuildControl__control297() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Select List Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Select List Field -->" & vbCrLf & "                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 81089, 88, True)
           Return __ctrl
@@ -351,7 +351,7 @@ Namespace ASP
         Private Function __BuildControl__control298() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 81225, 34, True)
           Return __ctrl
@@ -397,7 +397,7 @@ Namespace ASP
         Private Function __BuildControl__control299() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 81714, 30, True)
           Return __ctrl
@@ -438,7 +438,7 @@ Namespace ASP
         Private Function __BuildControl__control300() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Radio Buttons Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Radio Buttons Field -->" & vbCrLf & "                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 81750, 90, True)
           Return __ctrl
@@ -449,7 +449,7 @@ Namespace ASP
         Private Function __BuildControl__control301() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 81887, 34, True)
           Return __ctrl
@@ -483,7 +483,7 @@ Namespace ASP
         Private Function __BuildControl__control302() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 82098, 30, True)
           Return __ctrl
@@ -524,7 +524,7 @@ Namespace ASP
         Private Function __BuildControl__control303() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <!-- Date Picker Field -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Date Picker Field -->" & vbCrLf & "                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 82134, 88, True)
           Return __ctrl
@@ -535,7 +535,7 @@ Namespace ASP
         Private Function __BuildControl__control304() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 82290, 34, True)
           Return __ctrl
@@ -582,7 +582,7 @@ Namespace ASP
         Private Function __BuildControl__control306() As System.Web.UI.LiteralControl
 
           Dim __ctrl As System.Web.UI.LiteralControl
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 82610, 30, True)
           Return __ctrl
@@ -629,7 +629,7 @@ Namespace ASP
           Dim __ctrl As System.Web.UI.LiteralControl
           ' Closes a cell, a row and a table. These must already be open where this literal is
           ' added in GenericField2Div, or the page markup will not nest.
-          __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            ")
+          __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                        </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "            ")
           
           Me.__PageInspector_SetTraceData(__ctrl, Nothing, 82646, 98, True)
           Return __ctrl

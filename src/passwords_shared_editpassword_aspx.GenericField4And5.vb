@@ -49,7 +49,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As System.Web.UI.LiteralControl
         ' A carriage return, line feed and indentation are kept as output, so between inline
         ' elements they render as a single space.
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 91944, 30, True})
         Return __ctrl
     End Function
@@ -81,7 +81,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As System.Web.UI.LiteralControl
         ' The HTML comment in this literal is sent to the browser and is visible in the page
         ' source.
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + ChrW(13) + ChrW(10) + "                            <!-- Radio Buttons Field -->" + ChrW(13) + ChrW(10) + "                            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Radio Buttons Field -->" & vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 91980, 90, True})
         Return __ctrl
     End Function
@@ -92,7 +92,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control353() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                                ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 92117, 34, True})
         Return __ctrl
     End Function
@@ -122,7 +122,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control354() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 92328, 30, True})
         Return __ctrl
     End Function
@@ -150,7 +150,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control355() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + ChrW(13) + ChrW(10) + "                            <!-- Date Picker Field -->" + ChrW(13) + ChrW(10) + "                            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Date Picker Field -->" & vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 92364, 88, True})
         Return __ctrl
     End Function
@@ -161,7 +161,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control356() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                                ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 92520, 34, True})
         Return __ctrl
     End Function
@@ -205,7 +205,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control358() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 92840, 30, True})
         Return __ctrl
     End Function
@@ -238,7 +238,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         ' Closes the cell, row and table that were opened at the start of this field's block.
         ' Adding or removing one side without the other breaks the layout table for every field
         ' after it.
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                        </td>" + ChrW(13) + ChrW(10) + "                    </tr>" + ChrW(13) + ChrW(10) + "                </table>" + ChrW(13) + ChrW(10) + "            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                        </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 92876, 98, True})
         Return __ctrl
     End Function
@@ -284,7 +284,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control360() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + ChrW(13) + ChrW(10) + "            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 92980, 16, True})
         Return __ctrl
     End Function
@@ -297,8 +297,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As System.Web.UI.LiteralControl
         ' The outer table is 645px wide, with the label column fixed at 140px, which leaves 505px
         ' for the input column.
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                <table cellpadding=""0"" cellspacing=""0"" border=""0"" width=""645px"">" + ChrW(13) + ChrW(10) + "                    <tr>" + ChrW(13) + ChrW(10) + "                        <td style=""vertical-align: top; width: 140px;" + _
-            """>" + ChrW(13) + ChrW(10) + "                            <div style=""width: 140px;"">" + ChrW(13) + ChrW(10) + "                                ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                <table cellpadding=""0"" cellspacing=""0"" border=""0"" width=""645px"">" & vbCrLf & "                    <tr>" & vbCrLf & "                        <td style=""vertical-align: top; width: 140px;" & _
+            """>" & vbCrLf & "                            <div style=""width: 140px;"">" & vbCrLf & "                                ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 93067, 272, True})
         Return __ctrl
     End Function
@@ -357,8 +357,8 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As System.Web.UI.LiteralControl
         ' Closes the div and label cell opened before GenericField5Label and opens the input cell.
         ' The literal is one string split across source lines.
-        __ctrl = New System.Web.UI.LiteralControl("</div>" + ChrW(13) + ChrW(10) + "                        </td>" + ChrW(13) + ChrW(10) + "                        <td style=""vertical-ali" + _
-            "gn: top;"">" + ChrW(13) + ChrW(10) + "                            <!-- Text Field -->" + ChrW(13) + ChrW(10) + "                            ")
+        __ctrl = New System.Web.UI.LiteralControl("</div>" & vbCrLf & "                        </td>" & vbCrLf & "                        <td style=""vertical-ali" & _
+            "gn: top;"">" & vbCrLf & "                            <!-- Text Field -->" & vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 93503, 175, True})
         Return __ctrl
     End Function
@@ -369,7 +369,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control364() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                                ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 93724, 34, True})
         Return __ctrl
     End Function
@@ -395,7 +395,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control365() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 93833, 30, True})
         Return __ctrl
     End Function
@@ -423,7 +423,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control366() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + ChrW(13) + ChrW(10) + "                            <!-- Free Text Field -->" + ChrW(13) + ChrW(10) + "                            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Free Text Field -->" & vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 93869, 86, True})
         Return __ctrl
     End Function
@@ -434,7 +434,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control367() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                                ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 94005, 34, True})
         Return __ctrl
     End Function
@@ -465,7 +465,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control368() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 94166, 30, True})
         Return __ctrl
     End Function
@@ -493,7 +493,7 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control369() As System.Web.UI.LiteralControl
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + ChrW(13) + ChrW(10) + "                            <!-- Password Field -->" + ChrW(13) + ChrW(10) + "                            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <!-- Password Field -->" & vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 94202, 85, True})
         Return __ctrl
     End Function
@@ -506,9 +506,9 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As System.Web.UI.LiteralControl
         ' Starts a two-cell row: the password box goes in the 290px cell, and the copy button goes
         ' in a nested table in the next cell.
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                                <table cellpadding=""0"" cellspacing=""0"" border" + _
-            "=""0"">" + ChrW(13) + ChrW(10) + "                                    <tr>" + ChrW(13) + ChrW(10) + "                                        <td style=""width: 290px;"">" + _
-            "" + ChrW(13) + ChrW(10) + "                                            ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                <table cellpadding=""0"" cellspacing=""0"" border" & _
+            "=""0"">" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""width: 290px;"">" & _
+            "" & vbCrLf & "                                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 94337, 240, True})
         Return __ctrl
     End Function
@@ -545,9 +545,9 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As System.Web.UI.LiteralControl
         ' Ends the password cell and opens a nested table whose top-aligned cell holds
         ' CopyClipboard7.
-        __ctrl = New System.Web.UI.LiteralControl("" + ChrW(13) + ChrW(10) + "                                        </td>" + ChrW(13) + ChrW(10) + "                                        <td>" + ChrW(13) + ChrW(10) + "                        " + _
-            "                    <table cellpadding=""0"" cellspacing=""0"" border=""0"">" + ChrW(13) + ChrW(10) + "                                                <tr>" + ChrW(13) + ChrW(10) + "                           " + _
-            "                         <td valign=""top"">" + ChrW(13) + ChrW(10) + "                                                        ")
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                        <td>" & vbCrLf & "                        " & _
+            "                    <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & vbCrLf & "                                                <tr>" & vbCrLf & "                           " & _
+            "                         <td valign=""top"">" & vbCrLf & "                                                        ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 94748, 372, True})
         Return __ctrl
     End Function

@@ -22,7 +22,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control859() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                                &nbsp;Minute"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                            </div>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        ")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                                &nbsp;Minute" & vbCrLf & "                            </div>" & vbCrLf & "                        ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 171849, 108, True)
     Return __ctrl
@@ -70,7 +70,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control860() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                   </div>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                </fieldset>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"            </div>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"        ")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                   </div>" & vbCrLf & "                </fieldset>" & vbCrLf & "            </div>" & vbCrLf & "        ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 171963, 86, True)
     Return __ctrl
@@ -102,7 +102,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control861() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"        <!-- End of Validation Schedule Tab -->  "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"        <!-- Beginning of Browser Form Fields Tab (need background White and style settings so ajaxToolkit:PasswordStrength doesn't show cross tab. Also setting height above in javascript)-->"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"        ")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "        <!-- End of Validation Schedule Tab -->  " & vbCrLf & vbCrLf & "        <!-- Beginning of Browser Form Fields Tab (need background White and style settings so ajaxToolkit:PasswordStrength doesn't show cross tab. Also setting height above in javascript)-->" & vbCrLf & "        ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 172071, 256, True)
     Return __ctrl
@@ -110,7 +110,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control862() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"            <div id=""BrowserOuterDiv"" style=""padding: 10px; float: left;"">"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                The Browser Extension for Passwordstate stores the 'names' of the HTML Login elements for a web site. If <br />you need to manually change these for any reason, you can do so by modifying the values below."&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                <br /><br />"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                <table cellpadding=""0"" cellspacing=""0"" border=""0"">"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    <tr>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    <td style=""width: 150px; height: 28px;"">"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        <div style=""float: left;"">")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "            <div id=""BrowserOuterDiv"" style=""padding: 10px; float: left;"">" & vbCrLf & "                The Browser Extension for Passwordstate stores the 'names' of the HTML Login elements for a web site. If <br />you need to manually change these for any reason, you can do so by modifying the values below." & vbCrLf & "                <br /><br />" & vbCrLf & "                <table cellpadding=""0"" cellspacing=""0"" border=""0"">" & vbCrLf & "                    <tr>" & vbCrLf & "                    <td style=""width: 150px; height: 28px;"">" & vbCrLf & "                        <div style=""float: left;"">")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 172447, 537, True)
     Return __ctrl
@@ -132,7 +132,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control863() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl("</div>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    </td>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    <td>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        <div style=""float: left; width: 275px;"">")
+    __ctrl = New System.Web.UI.LiteralControl("</div>" & vbCrLf & "                    </td>" & vbCrLf & "                    <td>" & vbCrLf & "                        <div style=""float: left; width: 275px;"">")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 173060, 125, True)
     Return __ctrl
@@ -155,7 +155,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control864() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl("</div>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    </td>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    </tr>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    <tr>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    <td style=""width: 150px; height: 28px;"">"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        <div style=""float: left;"">")
+    __ctrl = New System.Web.UI.LiteralControl("</div>" & vbCrLf & "                    </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                    <tr>" & vbCrLf & "                    <td style=""width: 150px; height: 28px;"">" & vbCrLf & "                        <div style=""float: left;"">")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 173273, 200, True)
     Return __ctrl
@@ -177,7 +177,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control865() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl("</div>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    </td>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    <td>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        <div style=""float: left; width: 275px;"">")
+    __ctrl = New System.Web.UI.LiteralControl("</div>" & vbCrLf & "                    </td>" & vbCrLf & "                    <td>" & vbCrLf & "                        <div style=""float: left; width: 275px;"">")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 173549, 125, True)
     Return __ctrl
@@ -200,7 +200,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control866() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl("</div>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    </td>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    </tr>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                </table>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"            </div>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"        ")
+    __ctrl = New System.Web.UI.LiteralControl("</div>" & vbCrLf & "                    </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "            </div>" & vbCrLf & "        ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 173766, 116, True)
     Return __ctrl
@@ -250,7 +250,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control867() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"        <!-- End of Browser Form Fields Tab -->  "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"        ")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "        <!-- End of Browser Form Fields Tab -->  " & vbCrLf & vbCrLf & "        ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 173904, 65, True)
     Return __ctrl
@@ -321,7 +321,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control868() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(" "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"        ")
+    __ctrl = New System.Web.UI.LiteralControl(" " & vbCrLf & vbCrLf & "        ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 173992, 13, True)
     Return __ctrl
@@ -358,7 +358,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control869() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"       ")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "       ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 174011, 9, True)
     Return __ctrl
@@ -389,7 +389,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control870() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"     </div>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"            </div>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"     ")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "     </div>" & vbCrLf & "            </div>" & vbCrLf & "     ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 174043, 42, True)
     Return __ctrl
@@ -440,7 +440,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control871() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"    </div>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"          "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"         <div id=""popupFooter"" class=""popupFooter"">       "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"            ")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "    </div>" & vbCrLf & "          " & vbCrLf & "         <div id=""popupFooter"" class=""popupFooter"">       " & vbCrLf & "            ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 174108, 98, True)
     Return __ctrl
@@ -448,7 +448,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control872() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                ")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 174306, 18, True)
     Return __ctrl
@@ -471,7 +471,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control873() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                &nbsp;Password Reset tasks will be queued if Password updated."&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"            ")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                &nbsp;Password Reset tasks will be queued if Password updated." & vbCrLf & "            ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 174423, 94, True)
     Return __ctrl
@@ -503,7 +503,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control874() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"             ")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "             ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 174523, 15, True)
     Return __ctrl
@@ -511,7 +511,7 @@ End Function
 <System.Diagnostics.DebuggerNonUserCode>
 Private Function __BuildControl__control875() As System.Web.UI.LiteralControl
     Dim __ctrl As System.Web.UI.LiteralControl
-    __ctrl = New System.Web.UI.LiteralControl(""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                ")
+    __ctrl = New System.Web.UI.LiteralControl(vbCrLf & "                ")
     
     __PageInspector_SetTraceData(__ctrl, Nothing, 174639, 18, True)
     Return __ctrl

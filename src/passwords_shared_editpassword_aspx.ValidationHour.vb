@@ -327,9 +327,8 @@ Partial Public Class passwords_shared_editpassword_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control797() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = New Global.System.Web.UI.LiteralControl("" & _ 
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                &nbsp;Hour&nbsp;" & _ 
-            Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                &nbsp;Hour&nbsp;" & _
+            vbCrLf & "                                        ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 165556, 92, true})
 

@@ -40,9 +40,9 @@ Partial Class passwords_shared_editpassword_aspx
 
         ' Whitespace between the markup tags: two line breaks plus four spaces, 8 characters in
         ' all.
-        control = New System.Web.UI.LiteralControl(CType("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & _
-                Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & _
-                "    ", String))
+        control = New System.Web.UI.LiteralControl(vbCrLf & _
+                vbCrLf & _
+                "    ")
 
 
 
@@ -78,8 +78,8 @@ Partial Class passwords_shared_editpassword_aspx
         Dim control As System.Web.UI.LiteralControl
 
 
-        control = New System.Web.UI.LiteralControl(CType("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & _
-                "    ", String))
+        control = New System.Web.UI.LiteralControl(vbCrLf & _
+                "    ")
 
 
 
@@ -113,8 +113,8 @@ Partial Class passwords_shared_editpassword_aspx
         Dim control As System.Web.UI.LiteralControl
 
 
-        control = New System.Web.UI.LiteralControl(CType("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & _
-                "    ", String))
+        control = New System.Web.UI.LiteralControl(vbCrLf & _
+                "    ")
 
 
 
@@ -154,8 +154,8 @@ Partial Class passwords_shared_editpassword_aspx
         Dim control As System.Web.UI.LiteralControl
 
 
-        control = New System.Web.UI.LiteralControl(CType("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & _
-                "    ", String))
+        control = New System.Web.UI.LiteralControl(vbCrLf & _
+                "    ")
 
 
 
@@ -191,8 +191,8 @@ Partial Class passwords_shared_editpassword_aspx
         Dim control As System.Web.UI.LiteralControl
 
 
-        control = New System.Web.UI.LiteralControl(CType("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & _
-                "    ", String))
+        control = New System.Web.UI.LiteralControl(vbCrLf & _
+                "    ")
 
 
 
@@ -231,9 +231,9 @@ Partial Class passwords_shared_editpassword_aspx
         Dim control As System.Web.UI.LiteralControl
 
 
-        control = New System.Web.UI.LiteralControl(CType("  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & _
-                Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & _
-                "    ", String))
+        control = New System.Web.UI.LiteralControl("  " & vbCrLf & _
+                vbCrLf & _
+                "    ")
 
 
 
