@@ -29,7 +29,7 @@ Namespace ASP
             Dim headLiteral As Literal
             Dim codeBlock As RadCodeBlock
             Dim literal2 As LiteralControl
-            Dim radCodeBlock1 As RadCodeBlock
+            Dim scriptBlock As RadCodeBlock
             ' Child controls go into the head in the order they are added here, and that order is
             ' the order they render in. Moving a call changes the emitted head, for example
             ' placing the title before the stylesheet links.
@@ -49,8 +49,8 @@ Namespace ASP
             __parser.AddParsedSubObject(codeBlock)
             literal2 = Me.__BuildControl__control9()
             __parser.AddParsedSubObject(literal2)
-            radCodeBlock1 = Me.__BuildControlRadCodeBlock1()
-            __parser.AddParsedSubObject(radCodeBlock1)
+            scriptBlock = Me.__BuildControlRadCodeBlock1()
+            __parser.AddParsedSubObject(scriptBlock)
             Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 408, 44859, False})
             Return __ctrl
         End Function

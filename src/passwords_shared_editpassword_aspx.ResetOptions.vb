@@ -173,7 +173,7 @@ Namespace ASP
             pageView.ID = "PasswordResetOptionsTab"
             DirectCast(pageView, System.Web.UI.IAttributeAccessor).SetAttribute("style", "position: absolute; background-color: White; z-index: 100;")
             Dim introLiteral As System.Web.UI.LiteralControl = __BuildControl__control665()
-            Dim alertImage As System.Web.UI.WebControls.Image
+            Dim alertIcon As System.Web.UI.WebControls.Image
             Dim alertLiteral As System.Web.UI.LiteralControl
             Dim scheduleDiv As System.Web.UI.HtmlControls.HtmlGenericControl
             Dim endLiteral As System.Web.UI.LiteralControl
@@ -203,8 +203,8 @@ Namespace ASP
             parser.AddParsedSubObject(accountsCombo)
             imageLiteral = __BuildControl__control671()
             parser.AddParsedSubObject(imageLiteral)
-            alertImage = __BuildControlAlertImage()
-            parser.AddParsedSubObject(alertImage)
+            alertIcon = __BuildControlAlertImage()
+            parser.AddParsedSubObject(alertIcon)
             alertLiteral = __BuildControl__control672()
             parser.AddParsedSubObject(alertLiteral)
             scheduleDiv = __BuildControlDiv1()
