@@ -45,8 +45,7 @@ Partial Public Class passwords_shared_editpassword_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Public Overrides Function GetTypeHashCode() As Integer
-        Dim hashCode As Integer = 157816695
-        Return hashCode
+        Return 157816695
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -185,7 +185,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         __ctrl.Height = New System.Web.UI.WebControls.Unit(1.0R, System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.NewLineMode = CType(4, Global.Telerik.Web.UI.EditorNewLineModes)
         __ctrl.StripFormattingOptions = CType(128, Global.Telerik.Web.UI.EditorStripFormattingOptions)
-        __ctrl.ContentFilters = CType(CInt(System.Enum.ToObject(GetType(Global.Telerik.Web.UI.EditorFilters), 98947)), Global.Telerik.Web.UI.EditorFilters)
+        __ctrl.ContentFilters = CType(98947, Global.Telerik.Web.UI.EditorFilters)
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "position: absolute;")
         Me.__BuildControl__control604(__ctrl.CssFiles)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 138074, 679, False})

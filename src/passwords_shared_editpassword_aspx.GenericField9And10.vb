@@ -15,7 +15,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As System.Web.UI.WebControls.ImageButton
         Me.GenericField9VisibilityButton = New System.Web.UI.WebControls.ImageButton
         __ctrl = Me.GenericField9VisibilityButton
-        __ctrl.ApplyStyleSheetSkin(Me.Page)
+        __ctrl.ApplyStyleSheetSkin(Me)
         Me.GenericField9VisibilityButton.ID = "GenericField9VisibilityButton"
         Me.GenericField9VisibilityButton.ImageUrl = "~/images/zoomin.png"
         Me.GenericField9VisibilityButton.ToolTip = "Click to toggle password visibility"
@@ -38,7 +38,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As System.Web.UI.WebControls.ImageButton
         Me.GenericField9GeneratePasswordButton = New System.Web.UI.WebControls.ImageButton
         __ctrl = Me.GenericField9GeneratePasswordButton
-        __ctrl.ApplyStyleSheetSkin(Me.Page)
+        __ctrl.ApplyStyleSheetSkin(Me)
         Me.GenericField9GeneratePasswordButton.ID = "GenericField9GeneratePasswordButton"
         Me.GenericField9GeneratePasswordButton.ImageUrl = "~/images/generatepassword.png"
         Me.GenericField9GeneratePasswordButton.ToolTip = "Click to generate a new password"
@@ -122,7 +122,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As Telerik.Web.UI.RadComboBox
         Me.GenericField9Select = New Telerik.Web.UI.RadComboBox
         __ctrl = Me.GenericField9Select
-        __ctrl.ApplyStyleSheetSkin(Me.Page)
+        __ctrl.ApplyStyleSheetSkin(Me)
         Me.GenericField9Select.ID = "GenericField9Select"
         Me.GenericField9Select.Skin = "Metro"
         Me.GenericField9Select.CausesValidation = False
@@ -187,7 +187,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As System.Web.UI.WebControls.RadioButtonList
         Me.GenericField9Radio = New System.Web.UI.WebControls.RadioButtonList
         __ctrl = Me.GenericField9Radio
-        __ctrl.ApplyStyleSheetSkin(Me.Page)
+        __ctrl.ApplyStyleSheetSkin(Me)
         Me.GenericField9Radio.ID = "GenericField9Radio"
         Me.GenericField9Radio.RepeatDirection = System.Web.UI.WebControls.RepeatDirection.Horizontal
         Me.GenericField9Radio.RepeatLayout = System.Web.UI.WebControls.RepeatLayout.Flow
@@ -250,7 +250,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As Telerik.Web.UI.RadDatePicker
         Me.GenericField9Date = New Telerik.Web.UI.RadDatePicker
         __ctrl = Me.GenericField9Date
-        __ctrl.ApplyStyleSheetSkin(Me.Page)
+        __ctrl.ApplyStyleSheetSkin(Me)
         Me.GenericField9Date.ID = "GenericField9Date"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: middle;")
         Me.GenericField9Date.Width = New System.Web.UI.WebControls.Unit(440, System.Web.UI.WebControls.UnitType.Pixel)
@@ -393,7 +393,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As System.Web.UI.WebControls.Label
         Me.GenericField10Label = New System.Web.UI.WebControls.Label
         __ctrl = Me.GenericField10Label
-        __ctrl.ApplyStyleSheetSkin(Me.Page)
+        __ctrl.ApplyStyleSheetSkin(Me)
         Me.GenericField10Label.ID = "GenericField10Label"
         Me.GenericField10Label.Text = "Generic Field 10"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 118917, 87, False})
@@ -442,7 +442,7 @@ Partial Public Class passwords_shared_editpassword_aspx
         Dim __ctrl As System.Web.UI.WebControls.TextBox
         Me.GenericField10 = New System.Web.UI.WebControls.TextBox
         __ctrl = Me.GenericField10
-        __ctrl.ApplyStyleSheetSkin(Me.Page)
+        __ctrl.ApplyStyleSheetSkin(Me)
         Me.GenericField10.ID = "GenericField10"
         Me.GenericField10.Width = New System.Web.UI.WebControls.Unit(410, System.Web.UI.WebControls.UnitType.Pixel)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 119340, 76, False})

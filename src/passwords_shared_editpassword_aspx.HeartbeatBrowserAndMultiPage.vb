@@ -8,7 +8,7 @@ Private Function __BuildControlVal_MinuteRadComboBox() As Telerik.Web.UI.RadComb
     Dim __ctrl As Telerik.Web.UI.RadComboBox
     __ctrl = New Telerik.Web.UI.RadComboBox
     Val_MinuteRadComboBox = __ctrl
-    __ctrl.ApplyStyleSheetSkin(Me.Page)
+    __ctrl.ApplyStyleSheetSkin(Me)
     __ctrl.ID = "Val_MinuteRadComboBox"
     __ctrl.Skin = "Metro"
     __ctrl.Width = New System.Web.UI.WebControls.Unit(45, System.Web.UI.WebControls.UnitType.Pixel)
@@ -82,7 +82,7 @@ Private Function __BuildControlPasswordValidationTab() As Telerik.Web.UI.RadPage
     Dim __ctrl As Telerik.Web.UI.RadPageView
     __ctrl = New Telerik.Web.UI.RadPageView
     PasswordValidationTab = __ctrl
-    __ctrl.ApplyStyleSheetSkin(Me.Page)
+    __ctrl.ApplyStyleSheetSkin(Me)
     __ctrl.ID = "PasswordValidationTab"
     __ctrl.Attributes("style") = "position: absolute; background-color: White; z-index: 100;"
     Dim __parser As System.Web.UI.IParserAccessor = __ctrl
@@ -122,7 +122,7 @@ Private Function __BuildControlLabel6() As System.Web.UI.WebControls.Label
     Dim __ctrl As System.Web.UI.WebControls.Label
     __ctrl = New System.Web.UI.WebControls.Label
     Label6 = __ctrl
-    __ctrl.ApplyStyleSheetSkin(Me.Page)
+    __ctrl.ApplyStyleSheetSkin(Me)
     __ctrl.ID = "Label6"
     __ctrl.Text = "UserName Field ID:"
     
@@ -144,7 +144,7 @@ Private Function __BuildControlWebUser_ID() As System.Web.UI.WebControls.TextBox
     Dim __ctrl As System.Web.UI.WebControls.TextBox
     __ctrl = New System.Web.UI.WebControls.TextBox
     WebUser_ID = __ctrl
-    __ctrl.ApplyStyleSheetSkin(Me.Page)
+    __ctrl.ApplyStyleSheetSkin(Me)
     __ctrl.ID = "WebUser_ID"
     __ctrl.Width = New System.Web.UI.WebControls.Unit(410, System.Web.UI.WebControls.UnitType.Pixel)
     __ctrl.MaxLength = 200
@@ -167,7 +167,7 @@ Private Function __BuildControlLabel8() As System.Web.UI.WebControls.Label
     Dim __ctrl As System.Web.UI.WebControls.Label
     __ctrl = New System.Web.UI.WebControls.Label
     Label8 = __ctrl
-    __ctrl.ApplyStyleSheetSkin(Me.Page)
+    __ctrl.ApplyStyleSheetSkin(Me)
     __ctrl.ID = "Label8"
     __ctrl.Text = "Password Field ID:"
     
@@ -189,7 +189,7 @@ Private Function __BuildControlWebPassword_ID() As System.Web.UI.WebControls.Tex
     Dim __ctrl As System.Web.UI.WebControls.TextBox
     __ctrl = New System.Web.UI.WebControls.TextBox
     WebPassword_ID = __ctrl
-    __ctrl.ApplyStyleSheetSkin(Me.Page)
+    __ctrl.ApplyStyleSheetSkin(Me)
     __ctrl.ID = "WebPassword_ID"
     __ctrl.Width = New System.Web.UI.WebControls.Unit(410, System.Web.UI.WebControls.UnitType.Pixel)
     __ctrl.MaxLength = 200
@@ -212,7 +212,7 @@ Private Function __BuildControlBrowserPage() As Telerik.Web.UI.RadPageView
     Dim __ctrl As Telerik.Web.UI.RadPageView
     __ctrl = New Telerik.Web.UI.RadPageView
     BrowserPage = __ctrl
-    __ctrl.ApplyStyleSheetSkin(Me.Page)
+    __ctrl.ApplyStyleSheetSkin(Me)
     __ctrl.ID = "BrowserPage"
     __ctrl.Attributes("style") = "position: absolute; background-color: White; z-index: 100;"
     Dim __parser As System.Web.UI.IParserAccessor = __ctrl
@@ -262,7 +262,7 @@ Private Function __BuildControlRadMultiPage1() As Telerik.Web.UI.RadMultiPage
     Dim __ctrl As Telerik.Web.UI.RadMultiPage
     __ctrl = New Telerik.Web.UI.RadMultiPage
     RadMultiPage1 = __ctrl
-    __ctrl.ApplyStyleSheetSkin(Me.Page)
+    __ctrl.ApplyStyleSheetSkin(Me)
     __ctrl.ID = "RadMultiPage1"
     __ctrl.SelectedIndex = 0
     __ctrl.Width = New System.Web.UI.WebControls.Unit(714, System.Web.UI.WebControls.UnitType.Pixel)
@@ -370,7 +370,7 @@ Private Function __BuildControlRadAjaxPanel1() As Telerik.Web.UI.RadAjaxPanel
     Dim __ctrl As Telerik.Web.UI.RadAjaxPanel
     __ctrl = New Telerik.Web.UI.RadAjaxPanel
     RadAjaxPanel1 = __ctrl
-    __ctrl.ApplyStyleSheetSkin(Me.Page)
+    __ctrl.ApplyStyleSheetSkin(Me)
     __ctrl.ID = "RadAjaxPanel1"
     Dim __parser As System.Web.UI.IParserAccessor = __ctrl
     
@@ -401,7 +401,7 @@ Private Function __BuildControlMainPanel() As Telerik.Web.UI.RadAjaxPanel
     Dim __ctrl As Telerik.Web.UI.RadAjaxPanel
     __ctrl = New Telerik.Web.UI.RadAjaxPanel
     MainPanel = __ctrl
-    __ctrl.ApplyStyleSheetSkin(Me.Page)
+    __ctrl.ApplyStyleSheetSkin(Me)
     __ctrl.ID = "MainPanel"
     __ctrl.Width = New System.Web.UI.WebControls.Unit(100, System.Web.UI.WebControls.UnitType.Percentage)
     __ctrl.CssClass = "mainPanel"
@@ -460,7 +460,7 @@ Private Function __BuildControlImage3() As System.Web.UI.WebControls.Image
     Dim __ctrl As System.Web.UI.WebControls.Image
     __ctrl = New System.Web.UI.WebControls.Image
     Image3 = __ctrl
-    __ctrl.ApplyStyleSheetSkin(Me.Page)
+    __ctrl.ApplyStyleSheetSkin(Me)
     __ctrl.ID = "Image3"
     __ctrl.ImageUrl = "~/images/red-info-16.png"
     __ctrl.ImageAlign = System.Web.UI.WebControls.ImageAlign.AbsBottom

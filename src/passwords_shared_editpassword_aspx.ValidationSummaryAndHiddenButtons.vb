@@ -20,7 +20,7 @@ Partial Class passwords_shared_editpassword_aspx
 
         ' The theme skin is applied before the property assignments, so the values set below
         ' override the skin's. Moving this call after them would let the skin win.
-        summary.ApplyStyleSheetSkin(Me.Page)
+        summary.ApplyStyleSheetSkin(Me)
         summary.ID = "ValidationSummary1"
         ' Errors appear only in a client alert box. With ShowSummary off, nothing is rendered
         ' inline on the page.
@@ -134,7 +134,7 @@ Partial Class passwords_shared_editpassword_aspx
         Me.SaveButton2 = button
 
 
-        button.ApplyStyleSheetSkin(Me.Page)
+        button.ApplyStyleSheetSkin(Me)
         button.ID = "SaveButton2"
         ' Posting back through this button skips page validation, so the summary above never fires
         ' for it.
@@ -175,7 +175,7 @@ Partial Class passwords_shared_editpassword_aspx
         Me.AddAuditLink = linkbutton
 
 
-        linkbutton.ApplyStyleSheetSkin(Me.Page)
+        linkbutton.ApplyStyleSheetSkin(Me)
         linkbutton.ID = "AddAuditLink"
         ' The audit link posts back without running the page's validators.
         linkbutton.CausesValidation = false
@@ -212,7 +212,7 @@ Partial Class passwords_shared_editpassword_aspx
         Me.StartTimerButton = button
 
 
-        button.ApplyStyleSheetSkin(Me.Page)
+        button.ApplyStyleSheetSkin(Me)
         button.ID = "StartTimerButton"
         button.CausesValidation = false
         button.Text = ""
