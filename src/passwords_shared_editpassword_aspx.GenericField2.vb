@@ -38,16 +38,13 @@ Namespace ASP
 
           Dim __ctrl As System.Web.UI.WebControls.TextBox
           __ctrl = New System.Web.UI.WebControls.TextBox
-          ' The page field points at this same instance before any property is set, so page code
-          ' that reads GenericField2FreeText sees the configured box.
           Me.GenericField2FreeText = __ctrl
           ' The stylesheet theme is applied first, so the Width, Height, TextMode and Rows set
           ' below override any matching values from the skin.
           __ctrl.ApplyStyleSheetSkin(Me)
           __ctrl.ID = "GenericField2FreeText"
           __ctrl.Width = New System.Web.UI.WebControls.Unit(408, System.Web.UI.WebControls.UnitType.Pixel)
-          ' Height 75px over Rows 5 gives 15px per row. The style height decides the rendered
-          ' size, so changing Rows alone does not resize the box.
+          ' The 75px style height decides the rendered size, so changing Rows alone does not resize it.
           __ctrl.Height = New System.Web.UI.WebControls.Unit(75, System.Web.UI.WebControls.UnitType.Pixel)
           __ctrl.TextMode = System.Web.UI.WebControls.TextBoxMode.MultiLine
           __ctrl.Rows = 5

@@ -25,8 +25,6 @@ Partial Public Class passwords_shared_editpassword_aspx
     <DebuggerNonUserCode>
     Private Function __BuildControlGenericField3Label() As Label
         Dim ctrl As New Label()
-        ' The page field is assigned before the ID and other properties are set. Code that reads
-        ' GenericField3Label therefore gets this same instance.
         GenericField3Label = ctrl
         ' The theme skin is applied before any property is set, so every value assigned below
         ' overrides the skin. Setting a property ahead of this call would let the skin overwrite

@@ -9,8 +9,6 @@ Partial Public Class passwords_shared_editpassword_aspx
     Private Function __BuildControlGenericField4Select() As Global.Telerik.Web.UI.RadComboBox
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBox
         __ctrl = New Global.Telerik.Web.UI.RadComboBox
-        ' The field is assigned before the control is configured, so page code reaches this exact
-        ' instance through GenericField4Select.
         Me.GenericField4Select = __ctrl
         ' The page's style sheet theme is applied before any property below is set, so the
         ' explicit values that follow override whatever the skin sets. Moving this call below them
